@@ -1,0 +1,54 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox_About As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupP_MonthCall As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents RibbonBar2 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents BtnItem_MonthBallon As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Lbl_month1 As System.Windows.Forms.Label
+    Friend WithEvents ChkBox_ShowBallon As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_month2 As System.Windows.Forms.Label
+    Friend WithEvents LblBack_About As System.Windows.Forms.Label
+    Friend WithEvents linkLbL_About As System.Windows.Forms.LinkLabel
+    Friend WithEvents LbL_About_6 As System.Windows.Forms.Label
+    Friend WithEvents Pic_About_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_About_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents LbL_About_5 As System.Windows.Forms.Label
+    Friend WithEvents Txt_About_Email As System.Windows.Forms.TextBox
+    Friend WithEvents LbL_About_4 As System.Windows.Forms.Label
+    Friend WithEvents LbL_About_3 As System.Windows.Forms.Label
+    Friend WithEvents LbL_About_2 As System.Windows.Forms.Label
+    Friend WithEvents LbL_About_1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_Help As System.Windows.Forms.GroupBox
+    Friend WithEvents LblBack_Help As System.Windows.Forms.Label
+    Friend WithEvents PanelHelp_1 As System.Windows.Forms.Panel
+    Friend WithEvents LblHelp_1 As System.Windows.Forms.Label
+    Friend WithEvents ChkB_OnTop As System.Windows.Forms.CheckBox
+    Friend WithEvents BubbleBtn_MonthCAl As DevComponents.DotNetBar.BubbleButton
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents نمایشپنجرهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents حدیثیازحضرتمحمدصToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents نمایشرخدادوتاریخToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ذکرروزToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents فرستادنتاریخبهحافظهموقتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents امکاناتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents تنظیماتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents جستجوToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents دربارهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خروجToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents مبدلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents مدیریتکاغذدیواریToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents اطلاعاتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents تقویمماهانهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents اوقاتشرعیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
