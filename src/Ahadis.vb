@@ -39,3 +39,11 @@ Public Class Ahadis
     End Sub
 
 End Class
+''' <summary>
+''' One hadith of Hadis.xml: its text and who said it.
+''' </summary>
+<Serializable()> _
+Public Class Hadis
+    Public Property Text As String
+    Public Property Narrator As String
+End Class

@@ -869,3 +869,83 @@ Public Class Shamsi
     End Property
 
 End Class
+''' <summary>
+''' The day, month, event text, holiday flag, date text and picture path of one day of an event
+''' list (Shamsi, Ghamari, Personal).
+''' </summary>
+Public Interface IInfo
+    Property Day As String
+    Property Month As String
+    Property Events As String
+    Property Holiday As String
+    Property Dates As String
+    Property PicturePath As String
+End Interface
+''' <summary>
+''' IInfo without the holiday flag (Miladi).
+''' </summary>
+Public Interface IInfo2
+    Property Day As String
+    Property Month As String
+    Property Events As String
+    Property Dates As String
+    Property PicturePath As String
+End Interface
+''' <summary>
+''' The base of a phone book entry.
+''' </summary>
+<Serializable()> _
+Public Class PBInfo
+    Public Property Name As String
+End Class
+''' <summary>
+''' One city of Province_Code.xml with its telephone area code.
+''' </summary>
+<Serializable()> _
+Public Class CityCode
+    Public Property Code As String
+    Public Property City As String
+    Public Property Province As String
+End Class
+''' <summary>
+''' One city of a province in Province.xml: its name and the longitude and latitude, in degrees,
+''' that the prayer times are computed for.
+''' </summary>
+<Serializable()> _
+Public Class CityInfo
+    Public Property Name As String
+    Public Property Longitude As String
+    Public Property Latitude As String
+End Class
+Public Class Azarbayejan_SH : Inherits CityInfo : End Class
+Public Class Azarbayejan_GH : Inherits CityInfo : End Class
+Public Class Ardbil : Inherits CityInfo : End Class
+Public Class Esfahan : Inherits CityInfo : End Class
+Public Class Alborz : Inherits CityInfo : End Class
+Public Class Ilam : Inherits CityInfo : End Class
+Public Class Boshehr : Inherits CityInfo : End Class
+Public Class Tehran : Inherits CityInfo : End Class
+Public Class ChaharMahal : Inherits CityInfo : End Class
+Public Class Khorasan_J : Inherits CityInfo : End Class
+Public Class Khorasan_R : Inherits CityInfo : End Class
+Public Class Khorasan_SH : Inherits CityInfo : End Class
+Public Class Khozestan : Inherits CityInfo : End Class
+Public Class Zanjan : Inherits CityInfo : End Class
+Public Class Semnan : Inherits CityInfo : End Class
+Public Class Sistan : Inherits CityInfo : End Class
+Public Class Fars : Inherits CityInfo : End Class
+Public Class Qazvin : Inherits CityInfo : End Class
+Public Class Qom : Inherits CityInfo : End Class
+Public Class Kordestan : Inherits CityInfo : End Class
+Public Class Kerman : Inherits CityInfo : End Class
+Public Class Kermanshah : Inherits CityInfo : End Class
+Public Class Kohgiloye : Inherits CityInfo : End Class
+Public Class Golestan : Inherits CityInfo : End Class
+Public Class Guilan : Inherits CityInfo : End Class
+Public Class Lorestan : Inherits CityInfo : End Class
+Public Class Mazandaran : Inherits CityInfo : End Class
+Public Class Markazi : Inherits CityInfo : End Class
+Public Class Hormozgan : Inherits CityInfo : End Class
+Public Class Hamedan : Inherits CityInfo : End Class
+Public Class Yazd : Inherits CityInfo : End Class
+Public Class Others : Inherits CityInfo : End Class
