@@ -112,6 +112,9 @@ Partial Class FrmMain
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.نمایشپنجرهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.نمایشرخدادوتاریخToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.فرستادنتاریخبهحافظهموقتToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.مدیریتکاغذدیواریToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.حدیثیازحضرتمحمدصToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
