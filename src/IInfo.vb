@@ -949,3 +949,74 @@ Public Class Hormozgan : Inherits CityInfo : End Class
 Public Class Hamedan : Inherits CityInfo : End Class
 Public Class Yazd : Inherits CityInfo : End Class
 Public Class Others : Inherits CityInfo : End Class
+''' <summary>
+''' One day of the lunar (Hijri) year, with the same members and IInfo contract as Shamsi.
+''' </summary>
+<Serializable()> _
+Public Class Ghamari
+    'this is for reading from and writing into the ghamari.xml file
+    'public properties to handle by the serilizer and
+    'the form is public cause the form should see these properties
+    Implements IInfo
+
+    Private X_Day As String
+    Public Property Day As String Implements IInfo.Day
+        Get
+            Return X_Day
+        End Get
+        Set(ByVal value As String)
+            X_Day = value
+        End Set
+    End Property
+
+    Private X_Month As String
+    Public Property Month As String Implements IInfo.Month
+        Get
+            Return X_Month
+        End Get
+        Set(ByVal value As String)
+            X_Month = value
+        End Set
+    End Property
+
+    Private X_Events As String
+    Public Property Events As String Implements IInfo.Events
+        Get
+            Return X_Events
+        End Get
+        Set(ByVal value As String)
+            X_Events = value
+        End Set
+    End Property
+
+    Private X_Holiday As String
+    Public Property Holiday As String Implements IInfo.Holiday
+        Get
+            Return X_Holiday
+        End Get
+        Set(ByVal value As String)
+            X_Holiday = value
+        End Set
+    End Property
+
+    Private X_Dates As String
+    Public Property Dates As String Implements IInfo.Dates
+        Get
+            Return X_Dates
+        End Get
+        Set(ByVal value As String)
+            X_Dates = value
+        End Set
+    End Property
+
+    Private X_PicturePath As String
+    Public Property PicturePath As String Implements IInfo.PicturePath
+        Get
+            Return X_PicturePath
+        End Get
+        Set(ByVal value As String)
+            X_PicturePath = value
+        End Set
+    End Property
+
+End Class

@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class DataFilesTests
 
     ''' <summary>Runs a save test on a copy of the shipped file and puts the file back after.</summary>
