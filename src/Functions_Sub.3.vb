@@ -53,13 +53,13 @@ Partial Module Functions_Sub
         ' or non-numeric text. The day windows below test cmbDays.SelectedIndex, not _Day.
         _Day = Val(FrmMain.cmbDays.Text)
         _Latitude = Val(FrmMain.Txtlatitude.Text)
-        ' Latitude goes to every Sun call, and longitude goes only to loc2hor.
+        ' Longitude goes to every Sun call, for the noon hour, and latitude goes to loc2hor.
         Longitude = Val(FrmMain.Txtlongitude.Text)
 
         '\\\ Calculation OWGHAT
 
         'Hour Half1
-        OwghatSharee.Sun(_Month, _Day, 4, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, 4, Longitude)
         Dim _Hour, _Hour_2, _Hour_Maghreb, _Hour_Mozin As Single
         Dim Night_Length, Night_Part_1, Night_Part_2, _22, _18, Hour_Night As TimeSpan
         Dim Half_Text As String
@@ -73,15 +73,15 @@ Partial Module Functions_Sub
         ' The first argument to loc2hor is 108 here, 90.833 for lblTKh and lblGhKh, and 94.3 for
         ' lblAM. The two morning blocks subtract the loc2hor result from Array_Return(0), and the
         ' two evening blocks add it.
-        Dip_Degree_Bala = OwghatSharee.loc2hor(108, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(108, _Set, _Latitude)
         _Hour = OwghatSharee.Round(_Rise - Dip_Degree_Bala, 24)
         ' The second Sun call takes the hour just found instead of the starting guess of 4, so the
         ' values are taken at the estimated time. Without this pass, the result would rest on the
         ' guess alone.
-        OwghatSharee.Sun(_Month, _Day, _Hour, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, _Hour, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(108, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(108, _Set, _Latitude)
         _Hour = OwghatSharee.Round(_Rise - Dip_Degree_Bala, 24)
         Hour_Half_1 = Convert.ToDateTime(Format(OwghatSharee.Hms(_Hour), "HH:mm:ss"))
 
@@ -187,15 +187,15 @@ Partial Module Functions_Sub
         '===///=====\\\\|||\\\\=====\\\\\\\\=======\\\
 
         'Hour Half2
-        OwghatSharee.Sun(_Month, _Day, 6, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, 6, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, _Latitude)
         _Hour_2 = OwghatSharee.Round(_Rise - Dip_Degree_Bala, 24)
-        OwghatSharee.Sun(_Month, _Day, _Hour_2, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, _Hour_2, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, _Latitude)
         _Hour_2 = OwghatSharee.Round(_Rise - Dip_Degree_Bala, 24)
         Hour_Half_2 = Convert.ToDateTime(Format(OwghatSharee.Hms(_Hour_2), "HH:mm:ss"))
 
@@ -308,11 +308,11 @@ Partial Module Functions_Sub
         '===///=====\\\\|||\\\\=====\\\\\\\\=======\\\
 
         'Azan Zohr
-        OwghatSharee.Sun(_Month, _Day, 12, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, 12, Longitude)
         ' Zohr starts from hour 12 and reads Array_Return(0) after both calls, with no loc2hor
         ' step. The second call is made at the first result.
         _Transit = OwghatSharee.Array_Return(0)
-        OwghatSharee.Sun(_Month, _Day, _Transit, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, _Transit, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         Azan_Zohr = Convert.ToDateTime(Format(OwghatSharee.Hms(_Rise), "HH:mm:ss"))
 
@@ -406,15 +406,15 @@ Partial Module Functions_Sub
         '===///=====\\\\|||\\\\=====\\\\\\\\=======\\\
 
         'Azan Maghreb
-        OwghatSharee.Sun(_Month, _Day, 18, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, 18, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, _Latitude)
         _Hour_Maghreb = OwghatSharee.Round(_Rise + Dip_Degree_Bala, 24)
-        OwghatSharee.Sun(_Month, _Day, _Hour_Maghreb, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, _Hour_Maghreb, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(90.833, _Set, _Latitude)
         _Hour_Maghreb = OwghatSharee.Round(_Rise + Dip_Degree_Bala, 24)
         Hour_Maghreb = Convert.ToDateTime(Format(OwghatSharee.Hms(_Hour_Maghreb), "HH:mm:ss"))
 
@@ -498,17 +498,17 @@ Partial Module Functions_Sub
         '===///=====\\\\|||\\\\=====\\\\\\\\=======\\\
 
         'Mo'zin Maghreb
-        OwghatSharee.Sun(_Month, _Day, 18, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, 18, Longitude)
         ' This block starts again from hour 18 with 94.3 and does not reuse the lblGhKh result, so
         ' the two evening times are computed independently.
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(94.3, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(94.3, _Set, _Latitude)
         _Hour_Mozin = OwghatSharee.Round(_Rise + Dip_Degree_Bala, 24)
-        OwghatSharee.Sun(_Month, _Day, _Hour_Mozin, _Latitude)
+        OwghatSharee.Sun(_Month, _Day, _Hour_Mozin, Longitude)
         _Rise = OwghatSharee.Array_Return(0)
         _Set = OwghatSharee.Array_Return(1)
-        Dip_Degree_Bala = OwghatSharee.loc2hor(94.3, _Set, Longitude)
+        Dip_Degree_Bala = OwghatSharee.loc2hor(94.3, _Set, _Latitude)
         _Hour_Mozin = OwghatSharee.Round(_Rise + Dip_Degree_Bala, 24)
         Hour_Mozin = Convert.ToDateTime(Format(OwghatSharee.Hms(_Hour_Mozin), "HH:mm:ss"))
 
@@ -785,6 +785,34 @@ Partial Module Functions_Sub
 
         '====//////=====\\\\////=====\\\\\\\=======\\\
 
+    End Sub
+
+    ''' <summary>The cities of the province chosen in Combo, read from Province.xml, in the order of Cmbcitys.</summary>
+    Public X_Name_City As New List(Of String), X_longitude As New List(Of String), X_latitude As New List(Of String)
+
+    ''' <summary>
+    ''' Fills X_Name_City, X_longitude, X_latitude and FrmMain.Cmbcitys with the cities of the
+    ''' province chosen in Combo. Combo's items follow the province lists, with a separator before
+    ''' Others.
+    ''' </summary>
+    Public Sub Read_City(ByVal Combo As ComboBox)
+        Dim p As New province
+        p.Load()
+        Dim lists() As IEnumerable(Of CityInfo) = {p.Azarbayejan_SH, p.Azarbayejan_GH, p.Ardbil, p.Esfahan, p.Alborz, p.Ilam, _
+            p.Boshehr, p.Tehran, p.ChaharMahal, p.Khorasan_J, p.Khorasan_R, p.Khorasan_SH, p.Khozestan, p.Zanjan, p.Semnan, _
+            p.Sistan, p.Fars, p.Qazvin, p.Qom, p.Kordestan, p.Kerman, p.Kermanshah, p.Kohgiloye, p.Golestan, p.Guilan, _
+            p.Lorestan, p.Mazandaran, p.Markazi, p.Hormozgan, p.Hamedan, p.Yazd, New List(Of CityInfo), p.Others}
+        X_Name_City.Clear()
+        X_longitude.Clear()
+        X_latitude.Clear()
+        FrmMain.Cmbcitys.Items.Clear()
+        If Combo.SelectedIndex < 0 Or Combo.SelectedIndex >= lists.Length Then Exit Sub
+        For Each c As CityInfo In lists(Combo.SelectedIndex)
+            X_Name_City.Add(c.Name)
+            X_longitude.Add(c.Longitude)
+            X_latitude.Add(c.Latitude)
+            FrmMain.Cmbcitys.Items.Add(c.Name)
+        Next
     End Sub
 
 End Module
