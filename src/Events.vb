@@ -65,16 +65,24 @@ Public Module TodayEvents
         Return dateText.Substring(dateText.IndexOf("/"c) + 1)
     End Function
 
-    Public Sub ReadTodayEvents(ByVal today As Date)
+    ''' <summary>A day's solar, lunar and Gregorian events and "True" when it is a holiday in the solar or lunar list.</summary>
+    Public Function DayEvents(ByVal day As Date) As String()
         Dim list As New Events
         list.Load()
-        Dim s As Shamsi = list.Shamsi.Find(Function(x) x.Dates = MonthDay(M2S(today)))
-        Dim g As Ghamari = list.Ghamari.Find(Function(x) x.Dates = MonthDay(M2G(today)))
-        Dim d As Miladi = list.Miladi.Find(Function(x) x.Dates = Format(today, "MM/dd"))
-        SH = If(s Is Nothing, "", s.Events)
-        GH = If(g Is Nothing, "", g.Events)
-        M = If(d Is Nothing, "", d.Events)
-        HolidayToday = (s IsNot Nothing AndAlso s.Holiday = "True") Or (g IsNot Nothing AndAlso g.Holiday = "True")
+        Dim s As Shamsi = list.Shamsi.Find(Function(x) x.Dates = MonthDay(M2S(day)))
+        Dim g As Ghamari = list.Ghamari.Find(Function(x) x.Dates = MonthDay(M2G(day)))
+        Dim d As Miladi = list.Miladi.Find(Function(x) x.Dates = Format(day, "MM/dd"))
+        Dim holiday As Boolean = (s IsNot Nothing AndAlso s.Holiday = "True") Or (g IsNot Nothing AndAlso g.Holiday = "True")
+        Return {If(s Is Nothing, "", s.Events), If(g Is Nothing, "", g.Events), If(d Is Nothing, "", d.Events), holiday.ToString()}
+    End Function
+
+    ''' <summary>Sets SH, GH, M and HolidayToday for the day.</summary>
+    Public Sub ReadTodayEvents(ByVal today As Date)
+        Dim found() As String = DayEvents(today)
+        SH = found(0)
+        GH = found(1)
+        M = found(2)
+        HolidayToday = (found(3) = "True")
     End Sub
 
     ''' <summary>The events that have text, one a line, as the tray's balloon shows them.</summary>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 Partial Module Functions_Sub
-    Public myWallPaper As Wallpaper
+    Public myWallPaper As New Wallpaper
 
     Public Sub convertCapacity()
         Dim TextString As String

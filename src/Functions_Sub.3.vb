@@ -787,6 +787,19 @@ Partial Module Functions_Sub
 
     End Sub
 
+    ''' <summary>
+    ''' The list of p for the index of Cmbprovince's items, which follow the province lists with a
+    ''' separator before Others; Nothing for the separator or no province.
+    ''' </summary>
+    Public Function ProvinceCities(ByVal p As province, ByVal index As Integer) As IList
+        Dim lists() As IList = {p.Azarbayejan_SH, p.Azarbayejan_GH, p.Ardbil, p.Esfahan, p.Alborz, p.Ilam, _
+            p.Boshehr, p.Tehran, p.ChaharMahal, p.Khorasan_J, p.Khorasan_R, p.Khorasan_SH, p.Khozestan, p.Zanjan, p.Semnan, _
+            p.Sistan, p.Fars, p.Qazvin, p.Qom, p.Kordestan, p.Kerman, p.Kermanshah, p.Kohgiloye, p.Golestan, p.Guilan, _
+            p.Lorestan, p.Mazandaran, p.Markazi, p.Hormozgan, p.Hamedan, p.Yazd, Nothing, p.Others}
+        If index < 0 Or index >= lists.Length Then Return Nothing
+        Return lists(index)
+    End Function
+
     ''' <summary>The cities of the province chosen in Combo, read from Province.xml, in the order of Cmbcitys.</summary>
     Public X_Name_City As New List(Of String), X_longitude As New List(Of String), X_latitude As New List(Of String)
 
@@ -798,16 +811,13 @@ Partial Module Functions_Sub
     Public Sub Read_City(ByVal Combo As ComboBox)
         Dim p As New province
         p.Load()
-        Dim lists() As IEnumerable(Of CityInfo) = {p.Azarbayejan_SH, p.Azarbayejan_GH, p.Ardbil, p.Esfahan, p.Alborz, p.Ilam, _
-            p.Boshehr, p.Tehran, p.ChaharMahal, p.Khorasan_J, p.Khorasan_R, p.Khorasan_SH, p.Khozestan, p.Zanjan, p.Semnan, _
-            p.Sistan, p.Fars, p.Qazvin, p.Qom, p.Kordestan, p.Kerman, p.Kermanshah, p.Kohgiloye, p.Golestan, p.Guilan, _
-            p.Lorestan, p.Mazandaran, p.Markazi, p.Hormozgan, p.Hamedan, p.Yazd, New List(Of CityInfo), p.Others}
         X_Name_City.Clear()
         X_longitude.Clear()
         X_latitude.Clear()
         FrmMain.Cmbcitys.Items.Clear()
-        If Combo.SelectedIndex < 0 Or Combo.SelectedIndex >= lists.Length Then Exit Sub
-        For Each c As CityInfo In lists(Combo.SelectedIndex)
+        Dim list As IList = ProvinceCities(p, Combo.SelectedIndex)
+        If list Is Nothing Then Exit Sub
+        For Each c As CityInfo In list
             X_Name_City.Add(c.Name)
             X_longitude.Add(c.Longitude)
             X_latitude.Add(c.Latitude)

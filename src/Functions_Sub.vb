@@ -473,4 +473,21 @@ vorodi_eshtebah:
         MsgBox("مقدار معتبر وارد کنید - دوباره سعی کنید یا خارج شوید", MsgBoxStyle.Critical, "خطا")
     End Sub
 
+    ''' <summary>
+    ''' Same scheme as convertWeight, for length: eight units, indexes 0 to 7 in cboLengthFrom and
+    ''' cboLengthTo (inch, foot, yard, mile, millimetre, centimetre, metre, kilometre), with the
+    ''' result in TxtAnswerLength. The factor is the ratio of the two units' lengths in metres.
+    ''' </summary>
+    Sub convertLength()
+        On Error GoTo vorodi_eshtebah
+        Dim mabda As Single = FrmMain.txtConvertLength.Text       'دریافت عدد اولیه
+        Dim metr() As Double = {0.0254, 0.3048, 0.9144, 1609.344, 0.001, 0.01, 1, 1000}
+        Dim ziabsh As Single = metr(FrmMain.cboLengthFrom.SelectedIndex) / metr(FrmMain.cboLengthTo.SelectedIndex)
+
+        FrmMain.TxtAnswerLength.Text = calcConvert(mabda, ziabsh)    'نمایش جواب
+        Exit Sub
+vorodi_eshtebah:
+        MsgBox("مقدار معتبر وارد کنید - دوباره سعی کنید یا خارج شوید", MsgBoxStyle.Critical, "خطا")
+    End Sub
+
 End Module

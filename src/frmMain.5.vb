@@ -76,8 +76,9 @@ Partial Public Class FrmMain
         Call Hadis_Creator()
     End Sub
     ''' <summary>
-    ''' Each keystroke reloads every event list before filtering. CmbLoad indexes 0 to 3 pick the
-    ''' solar, lunar, Gregorian and personal lists; any other index leaves the grid unchanged.
+    ''' Each keystroke reloads every event list before filtering on the event text or Day. CmbLoad
+    ''' indexes 0 to 3 pick the solar, lunar, Gregorian and personal lists; any other index leaves
+    ''' the grid unchanged.
     ''' Contains is case-sensitive, and an empty box matches every row.
     ''' </summary>
     Private Sub Txt_Search_day_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Search_day.TextChanged
@@ -86,26 +87,26 @@ Partial Public Class FrmMain
 
         Select Case CmbLoad.SelectedIndex
             Case 0
-                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.vazhe.Contains(Txt_Search_day.Text) Or Shamsi.Tozihat.Contains(Txt_Search_day.Text) Or Shamsi.Masalebi.Contains(Txt_Search_day.Text) Or Shamsi.Day.Contains(Txt_Search_day.Text) Order By Shamsi.Day Select Shamsi
+                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.Events.Contains(Txt_Search_day.Text) Or Shamsi.Day.Contains(Txt_Search_day.Text) Order By Shamsi.Day Select Shamsi
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 1
-                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.vazhe.Contains(Txt_Search_day.Text) Or Ghamari.Tozihat.Contains(Txt_Search_day.Text) Or Ghamari.Masalebi.Contains(Txt_Search_day.Text) Or Ghamari.Day.Contains(Txt_Search_day.Text) Order By Ghamari.Day Select Ghamari
+                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.Events.Contains(Txt_Search_day.Text) Or Ghamari.Day.Contains(Txt_Search_day.Text) Order By Ghamari.Day Select Ghamari
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 2
-                Dim query1 = From Miladi In load.Miladi Where Miladi.vazhe.Contains(Txt_Search_day.Text) Or Miladi.Tozihat.Contains(Txt_Search_day.Text) Or Miladi.Masalebi.Contains(Txt_Search_day.Text) Or Miladi.Day.Contains(Txt_Search_day.Text) Order By Miladi.Day Select Miladi
+                Dim query1 = From Miladi In load.Miladi Where Miladi.Events.Contains(Txt_Search_day.Text) Or Miladi.Day.Contains(Txt_Search_day.Text) Order By Miladi.Day Select Miladi
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 3
-                Dim query1 = From Personal In load.Personal Where Personal.vazhe.Contains(Txt_Search_day.Text) Or Personal.Tozihat.Contains(Txt_Search_day.Text) Or Personal.Masalebi.Contains(Txt_Search_day.Text) Or Personal.Day.Contains(Txt_Search_day.Text) Order By Personal.Day Select Personal
+                Dim query1 = From Personal In load.Personal Where Personal.Events.Contains(Txt_Search_day.Text) Or Personal.Day.Contains(Txt_Search_day.Text) Order By Personal.Day Select Personal
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
         End Select
 
     End Sub
     ''' <summary>
-    ''' Same as the day search, but it matches and sorts on Month.
+    ''' Same as the day search, but it matches the event text or Month and sorts on Month.
     ''' </summary>
     Private Sub Txt_Search_Month_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Search_Month.TextChanged
         Dim load As New Events
@@ -113,24 +114,24 @@ Partial Public Class FrmMain
 
         Select Case CmbLoad.SelectedIndex
             Case 0
-                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.vazhe.Contains(Txt_Search_Month.Text) Or Shamsi.Tozihat.Contains(Txt_Search_Month.Text) Or Shamsi.Masalebi.Contains(Txt_Search_Month.Text) Or Shamsi.Month.Contains(Txt_Search_Month.Text) Order By Shamsi.Month Select Shamsi
+                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.Events.Contains(Txt_Search_Month.Text) Or Shamsi.Month.Contains(Txt_Search_Month.Text) Order By Shamsi.Month Select Shamsi
                 dgvShamsi.DataSource = query1.ToList
             Case 1
-                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.vazhe.Contains(Txt_Search_Month.Text) Or Ghamari.Tozihat.Contains(Txt_Search_Month.Text) Or Ghamari.Masalebi.Contains(Txt_Search_Month.Text) Or Ghamari.Month.Contains(Txt_Search_Month.Text) Order By Ghamari.Month Select Ghamari
+                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.Events.Contains(Txt_Search_Month.Text) Or Ghamari.Month.Contains(Txt_Search_Month.Text) Order By Ghamari.Month Select Ghamari
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 2
-                Dim query1 = From Miladi In load.Miladi Where Miladi.vazhe.Contains(Txt_Search_Month.Text) Or Miladi.Tozihat.Contains(Txt_Search_Month.Text) Or Miladi.Masalebi.Contains(Txt_Search_Month.Text) Or Miladi.Month.Contains(Txt_Search_Month.Text) Order By Miladi.Month Select Miladi
+                Dim query1 = From Miladi In load.Miladi Where Miladi.Events.Contains(Txt_Search_Month.Text) Or Miladi.Month.Contains(Txt_Search_Month.Text) Order By Miladi.Month Select Miladi
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 3
-                Dim query1 = From Personal In load.Personal Where Personal.vazhe.Contains(Txt_Search_Month.Text) Or Personal.Tozihat.Contains(Txt_Search_Month.Text) Or Personal.Masalebi.Contains(Txt_Search_Month.Text) Or Personal.Month.Contains(Txt_Search_Month.Text) Order By Personal.Month Select Personal
+                Dim query1 = From Personal In load.Personal Where Personal.Events.Contains(Txt_Search_Month.Text) Or Personal.Month.Contains(Txt_Search_Month.Text) Order By Personal.Month Select Personal
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
         End Select
     End Sub
     ''' <summary>
-    ''' Same as the day search, but it matches and sorts on Mozeo.
+    ''' Same as the day search, but it matches and sorts on the event text alone.
     ''' </summary>
     Private Sub Txt_search_Event_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_search_Event.TextChanged
         Dim load As New Events
@@ -138,19 +139,19 @@ Partial Public Class FrmMain
 
         Select Case CmbLoad.SelectedIndex
             Case 0
-                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.vazhe.Contains(Txt_search_Event.Text) Or Shamsi.Tozihat.Contains(Txt_search_Event.Text) Or Shamsi.Masalebi.Contains(Txt_search_Event.Text) Or Shamsi.Mozeo.Contains(Txt_search_Event.Text) Order By Shamsi.Mozeo Select Shamsi
+                Dim query1 = From Shamsi In load.Shamsi Where Shamsi.Events.Contains(Txt_search_Event.Text) Order By Shamsi.Events Select Shamsi
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 1
-                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.vazhe.Contains(Txt_search_Event.Text) Or Ghamari.Tozihat.Contains(Txt_search_Event.Text) Or Ghamari.Masalebi.Contains(Txt_search_Event.Text) Or Ghamari.Mozeo.Contains(Txt_search_Event.Text) Order By Ghamari.Mozeo Select Ghamari
+                Dim query1 = From Ghamari In load.Ghamari Where Ghamari.Events.Contains(Txt_search_Event.Text) Order By Ghamari.Events Select Ghamari
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 2
-                Dim query1 = From Miladi In load.Miladi Where Miladi.vazhe.Contains(Txt_search_Event.Text) Or Miladi.Tozihat.Contains(Txt_search_Event.Text) Or Miladi.Masalebi.Contains(Txt_search_Event.Text) Or Miladi.Mozeo.Contains(Txt_search_Event.Text) Order By Miladi.Mozeo Select Miladi
+                Dim query1 = From Miladi In load.Miladi Where Miladi.Events.Contains(Txt_search_Event.Text) Order By Miladi.Events Select Miladi
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
             Case 3
-                Dim query1 = From Personal In load.Personal Where Personal.vazhe.Contains(Txt_search_Event.Text) Or Personal.Tozihat.Contains(Txt_search_Event.Text) Or Personal.Masalebi.Contains(Txt_search_Event.Text) Or Personal.Mozeo.Contains(Txt_search_Event.Text) Order By Personal.Mozeo Select Personal
+                Dim query1 = From Personal In load.Personal Where Personal.Events.Contains(Txt_search_Event.Text) Order By Personal.Events Select Personal
                 dgvShamsi.DataSource = query1.ToList
                 Exit Select
         End Select

@@ -288,6 +288,17 @@ Namespace My
                 Me("EnabledRandom") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Password() As String
+            Get
+                Return CType(Me("Password"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Password") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -202,6 +202,7 @@ Public Class BubbleBar
     Private Sub TabAdded(item As BaseItem)
         TabStrip.Controls.Add(item.View)
         AddHandler CType(item, BubbleBarTab).Selected, Sub(tab) SelectedTab = tab
+        AddHandler CType(item, BubbleBarTab).ButtonsChanged, Sub(tab) If tab Is X_SelectedTab Then SelectedTab = tab
         If X_SelectedTab Is Nothing Then SelectedTab = item
     End Sub
 

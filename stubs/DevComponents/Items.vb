@@ -269,7 +269,7 @@ End Class
 ''' <summary>A tab of a bubble bar with its buttons.</summary>
 Public Class BubbleBarTab
     Inherits BaseItem
-    Public ReadOnly Property Buttons As New ItemCollection(Nothing)
+    Public ReadOnly Property Buttons As ItemCollection
     Public Property BackColor As Color
     Public Property BackColor2 As Color
     Public Property DarkBorderColor As Color
@@ -277,10 +277,12 @@ Public Class BubbleBarTab
     Public Property PredefinedColor As eTabItemColor
     Public Property TextColor As Color
     Friend Event Selected(tab As BubbleBarTab)
+    Friend Event ButtonsChanged(tab As BubbleBarTab)
 
     Public Sub New(container As IContainer)
         MyBase.New(New Button With {.AutoSize = True})
         container.Add(Me)
+        Buttons = New ItemCollection(Sub() RaiseEvent ButtonsChanged(Me))
         AddHandler View.Click, Sub() RaiseEvent Selected(Me)
     End Sub
 End Class

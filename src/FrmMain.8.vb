@@ -1,0 +1,198 @@
+Partial Public Class FrmMain
+
+    ''' <summary>The prayer times and city that the alarms of Timer1 compare with the clock.</summary>
+    Public Azan_S, Azan_Z, Azan_M, NimeSH_SH, City As String
+
+#Region "Today"
+    ''' <summary>A day in words: weekday, solar day, month and year.</summary>
+    Private Function FullShamsi(ByVal day As Date) As String
+        Dim persian As New Globalization.PersianCalendar
+        Return ShamsiWeekDayName(Weekday(day)) & " " & persian.GetDayOfMonth(day) & " " & ShamsiMonthName(persian.GetMonth(day)) & " " & persian.GetYear(day)
+    End Function
+
+    Private Function FullGhamari(ByVal day As Date) As String
+        Dim part() As String = M2G(day).Split("/"c)
+        Return CInt(part(2)) & " " & GhamariMonthName(CInt(part(1))) & " " & part(0)
+    End Function
+
+    Private Function FullMiladi(ByVal day As Date) As String
+        Return day.Day & " " & MiladiMonthName(day.Month) & " " & day.Year
+    End Function
+
+    ''' <summary>Fills one day's panel (today or tomorrow) and returns its events, one a line.</summary>
+    Private Function ShowDay(ByVal day As Date, ByVal full As Label, ByVal shamsi As Label, ByVal ghamari As Label, ByVal miladi As Label, _
+                             ByVal events As Label, ByVal count As Label, ByVal zekrLabel As Label, ByVal holidayPicture As PictureBox) As String
+        Dim found() As String = DayEvents(day)
+        full.Text = FullShamsi(day)
+        shamsi.Text = M2S(day)
+        ghamari.Text = FullGhamari(day)
+        miladi.Text = FullMiladi(day)
+        Dim lines As String = SetLine(found.Take(3).ToArray())
+        events.Text = If(lines = "", "هیچ رخدادی در این روز ثبت نشده است", lines)
+        count.Text = found.Take(3).Count(Function(x) x <> "")
+        zekrLabel.Text = Zekr(Weekday(day))
+        holidayPicture.Image = If(found(3) = "True" Or Weekday(day) = vbFriday, Pic_H.Image, Pic_NH.Image)
+        Return lines
+    End Function
+
+    ''' <summary>
+    ''' Fills the today view, the tomorrow panel, the top panel and the tray's date captions, and
+    ''' brings the saved settings, the wallpaper list and the alerts into their controls.
+    ''' </summary>
+    Public Sub Load_Form()
+        ReadTodayEvents(Date.Today)
+        ShowDay(Date.Today.AddDays(1), LblFullSH_Tom, LblSH_Tom, LblGH_Tom, LblMiladi_Tom, LblEvent_Tom, Lbl_N_Tom, LblZekr_Tom, Pic_Holiday_Tom)
+        ShowDay(Date.Today, LblFullDate, LblSHDate, LblGHDate, LblMiladiDate, LblEvent, Lbl_N, LblZekr, Pic_Holiday)
+        LblKabise.Text = "سال " & Shamsi_Year & If(New Globalization.PersianCalendar().IsLeapYear(Shamsi_Year), " کبیسه است", " کبیسه نیست")
+        Lbl_SH.Text = Shamsi_Day & "/" & Shamsi_Month
+        Lbl_GH.Text = M2G(Date.Today).Substring(5)
+        Lbl_M.Text = Date.Today.Day & "/" & Date.Today.Month
+
+        LblAnimal_Up.Text = "سالِ " & AnimalNames(Shamsi_Year)
+        PicAnimal.Image = CType(Controls("PicAnimal" & AnimalPicture(Shamsi_Year)), PictureBox).Image
+        Dim season As Integer = (Shamsi_Month - 1) \ 3 + 1
+        LblFasl_Tol.Text = {"بهار", "تابستان", "پاییز", "زمستان"}(season - 1)
+        PictureSeason.Image = CType(Controls("PicSeason" & season), PictureBox).Image
+
+        ToolStripMenuItem2.Text = SHamsiDate
+        ToolStripMenuItem3.Text = LblFullDate.Text
+        ToolStripMenuItem4.Text = M2G(Date.Today)
+        ToolStripMenuItem5.Text = LblGHDate.Text
+        ToolStripMenuItem6.Text = Format(Date.Today, "yyyy/MM/dd")
+        ToolStripMenuItem7.Text = LblMiladiDate.Text
+        ToolStripMenuItem8.Text = ShamsiWeekDayName(ShamsiWeekDay)
+        ToolStripMenuItem9.Text = Shamsi_Day & " " & ShamsiMonthName(Shamsi_Month)
+        ToolStripMenuItem10.Text = Date.Today.ToString("dddd, d MMMM yyyy", Globalization.CultureInfo.InvariantCulture)
+        ToolStripMenuItem11.Text = LblFullDate.Text & " برابر با " & LblGHDate.Text & " و " & LblMiladiDate.Text
+        NotifyIcon1.Text = "امروز " & LblFullDate.Text
+
+        RadioBtn_ShowBallon1.Checked = (My.Settings.ShowBallon = 1)
+        RadioBtn_ShowBallon2.Checked = (My.Settings.ShowBallon = 2)
+        RadioIcon_Day.Checked = (My.Settings.NotifyIcon = 0)
+        RadioIcon_WDay.Checked = (My.Settings.NotifyIcon = 1)
+        RadioIcon_Hybrid.Checked = (My.Settings.NotifyIcon = 2)
+        Dim iconDay As Integer = My.Settings.IconDay, iconWDay As Integer = My.Settings.IconWDay
+        RadioBtn_Notify1.Checked = (iconDay = 0)
+        RadioBtn_Notify2.Checked = (iconDay = 1)
+        RadioBtn_Notify3.Checked = (iconDay = 2)
+        RadioBtn_Notify4.Checked = (iconWDay = 0)
+        RadioBtn_Notify5.Checked = (iconWDay = 1)
+        RadioBtn_Notify6.Checked = (iconWDay = 2)
+        My.Settings.IconDay = iconDay
+        My.Settings.IconWDay = iconWDay
+        ChkPicMEnable.Checked = My.Settings.EnabledPicM
+        ChkPicMRandom.Checked = My.Settings.EnabledRandom
+        UpdateSettingsGroup()
+
+        lvWallPapers.Items.Clear()
+        GetList()
+        ReadTasks()
+        LoadTasks()
+        If My.Settings.ShowMonthCAl Then FrmMonthCal.Show()
+    End Sub
+
+    ''' <summary>The clock-driven texts of the top and bottom panels: today, the next azan and Nowruz.</summary>
+    Public Sub Event_Timer()
+        LblToday_Tol.Text = "امروز " & LblFullDate.Text & " برابر با " & LblGHDate.Text & " و " & LblMiladiDate.Text
+        Dim clock As String = Format(TimeOfDay, "HH:mm:ss")
+        If Azan_S <> "" Then
+            If clock < Azan_S Then
+                LblAzan_Up.Text = "اذان صبح به افق " & City & " : " & Azan_S
+            ElseIf clock < Azan_Z Then
+                LblAzan_Up.Text = "اذان ظهر به افق " & City & " : " & Azan_Z
+            ElseIf clock < Azan_M Then
+                LblAzan_Up.Text = "اذان مغرب به افق " & City & " : " & Azan_M
+            Else
+                LblAzan_Up.Text = "نیمه شب شرعی به افق " & City & " : " & NimeSH_SH
+            End If
+        End If
+        Dim nowruz As Date = S2M((Shamsi_Year + 1) & "/01/01")
+        LblToNewYear_Up.Text = DateDiff(DateInterval.Day, Date.Today, nowruz) & " روز مانده تا نوروز " & (Shamsi_Year + 1)
+    End Sub
+
+    ''' <summary>
+    ''' The once-a-day notice of the second balloon setting: a small window with the day's date,
+    ''' events and picture, closing by itself after the balloon time.
+    ''' </summary>
+    Public Sub ShowLoadAlert()
+        Dim alert As New Form With {.FormBorderStyle = FormBorderStyle.FixedToolWindow, .ShowInTaskbar = False, .TopMost = True, _
+            .RightToLeft = RightToLeft.Yes, .Text = LblSHDate.Text, .Size = New Size(300, 140), .StartPosition = FormStartPosition.Manual}
+        alert.Location = New Point(Screen.PrimaryScreen.WorkingArea.Right - 310, Screen.PrimaryScreen.WorkingArea.Bottom - 150)
+        alert.Controls.Add(New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, _
+            .Text = LblFullDate.Text & vbCrLf & LblEvent.Text})
+        alert.Controls.Add(New PictureBox With {.Dock = DockStyle.Left, .Width = 60, .Image = PicEvent.Image, .SizeMode = PictureBoxSizeMode.Zoom})
+        Dim closer As New Timer With {.Interval = Math.Max(1000, CInt(Val(Txt_TimeBallon.Text) * 100))}
+        AddHandler closer.Tick, Sub()
+                                    closer.Dispose()
+                                    alert.Close()
+                                End Sub
+        alert.Show()
+        closer.Start()
+    End Sub
+
+    ''' <summary>Shows a hadith of Hadis.xml, chosen at random, in LblHadis.</summary>
+    Public Sub Hadis_Creator()
+        Dim book As New Ahadis
+        book.Load()
+        If book.Hadis Is Nothing OrElse book.Hadis.Count = 0 Then Exit Sub
+        Randomize()
+        Dim h As Hadis = book.Hadis(CInt(Int(book.Hadis.Count * Rnd())))
+        LblHadis.Text = h.Narrator & " :" & vbCrLf & h.Text
+    End Sub
+#End Region
+
+#Region "Views"
+    ''' <summary>Shows one view of the main window and hides the others.</summary>
+    Private Sub ShowView(ByVal view As GroupBox)
+        For Each box As GroupBox In {GroupBox_Calendar, GroupBox_Search, GroupBox_OwghatSH, GroupBox_GHamariSetting, GroupBox_Diffrent, _
+                                     GroupBox_About, GroupBox_Help, GroupBox_Convert, GroupBox_Information, GroupBox_Alert, GroupBox_WallManage}
+            box.Visible = box Is view
+        Next
+    End Sub
+
+    Public Sub M_Calendar()
+        ShowView(GroupBox_Calendar)
+    End Sub
+
+    Public Sub M_Search()
+        ShowView(GroupBox_Search)
+    End Sub
+
+    Public Sub M_Owghat()
+        ShowView(GroupBox_OwghatSH)
+    End Sub
+
+    Public Sub M_GHamariSeting()
+        ShowView(GroupBox_GHamariSetting)
+    End Sub
+
+    Public Sub M_Diffrent()
+        ShowView(GroupBox_Diffrent)
+    End Sub
+
+    Public Sub M_About()
+        ShowView(GroupBox_About)
+    End Sub
+
+    Public Sub M_Help()
+        ShowView(GroupBox_Help)
+    End Sub
+
+    Public Sub M_Convert()
+        ShowView(GroupBox_Convert)
+    End Sub
+
+    Public Sub M_Information()
+        ShowView(GroupBox_Information)
+    End Sub
+
+    Public Sub M_Alert()
+        ShowView(GroupBox_Alert)
+    End Sub
+
+    Public Sub M_WallManage()
+        ShowView(GroupBox_WallManage)
+    End Sub
+#End Region
+
+End Class
