@@ -148,7 +148,7 @@ Partial Public Class FrmMain
         SH_Day = Tarfi_N.GetDayOfMonth(G_Date)
         Dim Year As Integer = Tarfi_N.GetYear(G_Date)
         S_Date = "" & SH_Year & "/" & Format(Val(SH_Month), "00") & "/" & Format(Val(SH_Day), "00") & ""
-        Lbl_WD_Resault.Text = ShamsiWeekDayName(WeekDay(Tarfi_N.GetDayOfWeek(G_Date).ToString))
+        Lbl_WD_Resault.Text = ShamsiWeekDayName(WeekDay(G_Date))
     End Sub
 #End Region
     ''' <summary>

@@ -195,4 +195,137 @@ Partial Public Class FrmMain
     End Sub
 #End Region
 
+#Region "Settings"
+    Private Sub BtnItem_NothfyIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnItem_NothfyIcon.Click
+        Panel_Settings.Visible = True
+        Panel_Information.Visible = False
+        Panel_Application.Visible = False
+        GroupP_ShowBallon.Visible = False
+        GroupP_MonthCall.Visible = False
+        GroupP_NotifyIcon.Visible = True
+        GroupP_Startup.Visible = False
+    End Sub
+
+    Private Sub BtnItem_Startup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnItem_Startup.Click
+        Panel_Settings.Visible = True
+        Panel_Information.Visible = False
+        Panel_Application.Visible = False
+        GroupP_ShowBallon.Visible = False
+        GroupP_MonthCall.Visible = False
+        GroupP_NotifyIcon.Visible = False
+        GroupP_Startup.Visible = True
+    End Sub
+
+    ''' <summary>The tray icon of the icon mode: the day's number or the weekday (mode 2 alternates in Timer1).</summary>
+    Private Sub ShowTrayIcon()
+        If My.Settings.NotifyIcon = 1 Then
+            NotifyIcon1.Icon = New Icon(System.Windows.Forms.Application.StartupPath & "\Weekday" & My.Settings.IconWDay & "\" & ShamsiWeekDay & ".ico")
+        Else
+            NotifyIcon1.Icon = New Icon(System.Windows.Forms.Application.StartupPath & "\Icons" & My.Settings.IconDay & "\" & Shamsi_Day & ".ico")
+        End If
+    End Sub
+
+    Private Sub RadioIcon_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioIcon_Day.CheckedChanged, RadioIcon_WDay.CheckedChanged, RadioIcon_Hybrid.CheckedChanged
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
+        My.Settings.NotifyIcon = Array.IndexOf({RadioIcon_Day, RadioIcon_WDay, RadioIcon_Hybrid}, sender)
+        My.Settings.Save()
+        ShowTrayIcon()
+    End Sub
+
+    Private Sub RadioBtn_Notify3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioBtn_Notify3.CheckedChanged
+        If Not RadioBtn_Notify3.Checked Then Exit Sub
+        My.Settings.IconDay = 2
+        My.Settings.Save()
+        ShowTrayIcon()
+    End Sub
+
+    Private Sub RadioBtn_WeekdayIcons_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioBtn_Notify4.CheckedChanged, RadioBtn_Notify5.CheckedChanged, RadioBtn_Notify6.CheckedChanged
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
+        My.Settings.IconWDay = Array.IndexOf({RadioBtn_Notify4, RadioBtn_Notify5, RadioBtn_Notify6}, sender)
+        My.Settings.Save()
+        ShowTrayIcon()
+    End Sub
+
+    ''' <summary>Registers the program to run at system start with -startup, or takes it away.</summary>
+    Private Sub chkStartup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStartup.CheckedChanged
+        Using run As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+            If chkStartup.Checked Then
+                run.SetValue("PrineRaCalendar5", """" & System.Windows.Forms.Application.ExecutablePath & """ -startup")
+            Else
+                run.DeleteValue("PrineRaCalendar5", False)
+            End If
+        End Using
+        My.Settings.ShowStartup = chkStartup.Checked
+        My.Settings.Save()
+    End Sub
+#End Region
+
+#Region "Tray"
+    Private Sub آیکونکنارساعتToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles آیکونکنارساعتToolStripMenuItem.Click
+        Me.Show()
+        M_Diffrent()
+        BtnItem_NothfyIcon_Click(sender, e)
+    End Sub
+
+    Private Sub حدیثیازحضرتمحمدصToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles حدیثیازحضرتمحمدصToolStripMenuItem.Click
+        Call Hadis_Creator()
+        NotifyIcon1.ShowBalloonTip(10000, "حدیث", LblHadis.Text, ToolTipIcon.Info)
+    End Sub
+
+    Private Sub دفترچهتلفنToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دفترچهتلفنToolStripMenuItem.Click
+        FrmPhoneBook.Show()
+    End Sub
+#End Region
+
+#Region "WallPaper"
+    ''' <summary>The style (column 1) of the selected wallpaper row; the list is saved.</summary>
+    Private Sub SetWallpaperStyle(ByVal style As String)
+        cbListViewCombo.Visible = False
+        If lvWallPapers.SelectedItems.Count = 0 Then Exit Sub
+        lvWallPapers.SelectedItems(0).SubItems(1).Text = style
+        PicDesk.AccessibleDescription = style
+        Call SaveList()
+    End Sub
+
+    Private Sub BtnCentered_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCentered.Click
+        SetWallpaperStyle("Centered")
+    End Sub
+
+    Private Sub BtnTiled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTiled.Click
+        SetWallpaperStyle("Tiled")
+    End Sub
+
+    Private Sub BtnStretched_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStretched.Click
+        SetWallpaperStyle("Stretched")
+    End Sub
+
+    Private Sub cbListViewCombo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbListViewCombo.SelectionChangeCommitted
+        If lvItem IsNot Nothing Then lvItem.Selected = True
+        SetWallpaperStyle(cbListViewCombo.Text)
+    End Sub
+#End Region
+
+#Region "City codes"
+    Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem5.Click
+        Panel_Settings.Visible = False
+        Panel_Information.Visible = False
+        Panel_Application.Visible = True
+        GroupP_ShowNumDay.Visible = False
+        GroupP_WeekdayN.Visible = False
+        GroupP_YearName.Visible = False
+        GroupP_CodeProvince.Visible = True
+        Txt_CityCodes_TextChanged(Txt_CityCodes, e)
+    End Sub
+
+    ''' <summary>The cities of Province_Code.xml whose field holds the text typed in its box.</summary>
+    Private Sub Txt_CityCodes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_CityCodes.TextChanged, Txt_CityName.TextChanged, Txt_CityProvince.TextChanged
+        Dim codes As New Province_Code
+        codes.Load()
+        Dim find As String = CType(sender, TextBox).Text
+        Dim field As Func(Of CityCode, String) = If(sender Is Txt_CityCodes, Function(c As CityCode) c.Code, _
+            If(sender Is Txt_CityName, Function(c As CityCode) c.City, Function(c As CityCode) c.Province))
+        DgvCode.DataSource = codes.CityCode.Where(Function(c) field(c).Contains(find)).ToList()
+    End Sub
+#End Region
+
 End Class

@@ -230,6 +230,10 @@ Partial Public Class FrmMain
         Me.LblBack_Help.Name = "LblBack_Help"
         Me.LblBack_Help.Size = New System.Drawing.Size(491, 329)
         '
+        'cbListViewCombo
+        '
+        Me.cbListViewCombo.Items.AddRange(New Object() {"Centered", "Tiled", "Stretched"})
+        '
         'Timer3
         '
         Me.Timer3.Interval = 1000

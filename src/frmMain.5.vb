@@ -435,6 +435,7 @@ ErrorTrap:
         If e.NewExpandedValue = True Then
             ListView_thumb.Items.Clear()
             ListView_thumb.LargeImageList = ImageList1
+            frmprogress = New FrmProgress
             frmprogress.Maximum = lvWallPapers.Items.Count
             Dim t1 As New System.Threading.Thread(AddressOf Start)
             t1.Start()

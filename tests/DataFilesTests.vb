@@ -2,17 +2,6 @@
 
 Public Class DataFilesTests
 
-    ''' <summary>Runs a save test on a copy of the shipped file and puts the file back after.</summary>
-    Friend Shared Sub KeepFile(name As String, body As Action)
-        Dim path As String = IO.Path.Combine(Application.StartupPath, name)
-        Dim saved As Byte() = File.ReadAllBytes(path)
-        Try
-            body()
-        Finally
-            File.WriteAllBytes(path, saved)
-        End Try
-    End Sub
-
     <Fact>
     Public Sub Hadis_xml_loads_and_round_trips()
         Dim book As New Ahadis

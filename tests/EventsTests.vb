@@ -18,7 +18,7 @@ Public Class EventsTests
     <Fact>
     Public Sub An_edit_saved_is_read_back()
         Dim files = {"shamsi.xml", "ghamari.xml", "miladi.xml", "personal.xml"}
-        DataFilesTests.KeepFile(files(0), Sub() DataFilesTests.KeepFile(files(1), Sub() DataFilesTests.KeepFile(files(2), Sub() DataFilesTests.KeepFile(files(3),
+        KeepFile(files(0), Sub() KeepFile(files(1), Sub() KeepFile(files(2), Sub() KeepFile(files(3),
             Sub()
                 Dim list As New Events
                 list.Load()

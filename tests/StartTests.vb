@@ -1,8 +1,12 @@
 Public Class StartTests
 
-    ''' <summary>FrmMain as the program starts it: the default instance, shown, its Load run.</summary>
+    ''' <summary>
+    ''' FrmMain as the program starts it: the default instance, shown, its Load run. Its tray icon is
+    ''' not finalized when the runner ends: Mono's would close a balloon on the X display then gone.
+    ''' </summary>
     Friend Shared Function Started() As FrmMain
         Dim f As FrmMain = OwghatTests.Main
+        GC.SuppressFinalize(f.NotifyIcon1)
         f.Show()
         Application.DoEvents()
         Return f
