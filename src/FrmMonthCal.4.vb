@@ -59,12 +59,13 @@ Partial Public Class FrmMonthCal
         For i As Integer = 1 To 42
             Dim cell As Label = DayCell(i)
             Dim day As Integer = i - start
-            cell.Visible = day >= 1 And day <= days
-            cell.Text = If(cell.Visible, CStr(day), "")
+            Dim inMonth As Boolean = day >= 1 And day <= days
+            cell.Visible = inMonth
+            cell.Text = If(inMonth, CStr(day), "")
             cell.Tag = day
             cell.ForeColor = Color.Black
             cell.Font = New Font(cell.Font, FontStyle.Regular)
-            If Not cell.Visible Then Continue For
+            If Not inMonth Then Continue For
             Dim d As Date = first.AddDays(day - 1)
             Dim solar As Shamsi = list.Shamsi.Find(Function(x) x.Dates = Format(CInt(Month1), "00") & "/" & Format(day, "00"))
             Dim lunar As Ghamari = list.Ghamari.Find(Function(x) x.Dates = M2G(d).Substring(5))

@@ -26,7 +26,8 @@ Friend Module Helpers
             AddHandler timer.Tick, Sub()
                                        For Each box As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                            If box.GetType().Name.Contains("MessageBox") Then
-                                               texts.Add(String.Join(" ", box.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & box.Text)
+                                               Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                               texts.Add(If(message Is Nothing, "", message.GetValue(box)) & " " & box.Text)
                                                box.DialogResult = result
                                            End If
                                        Next
