@@ -135,9 +135,10 @@ Partial Public Class FrmMain
     Private Sub Btnt_WD_Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnt_WD_Calculate.Click
         On Error Resume Next
         Dim Tarfi_N As New PersianCalendar
-        ' In Visual Basic a string compared with Nothing is equal to "", so an empty box triggers
-        ' this message.
-        If Txt_WD_Date.Text = Nothing Then MsgBox("لطفا تاریخ را وارد نمایید", MsgBoxStyle.MsgBoxRight) : Exit Sub
+        ' The box's mask keeps its slashes in Text, so they are taken out before the compare. In
+        ' Visual Basic a string compared with Nothing is equal to "", so an empty box triggers this
+        ' message.
+        If Trim(Replace(Txt_WD_Date.Text, "/", "")) = Nothing Then MsgBox("لطفا تاریخ را وارد نمایید", MsgBoxStyle.MsgBoxRight) : Exit Sub
         Dim G_Date As DateTime = S2M(Txt_WD_Date.Text)
         Dim S_Date As String
         Dim SH_Day As Integer

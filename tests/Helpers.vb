@@ -38,6 +38,11 @@ Friend Module Helpers
         Return texts
     End Function
 
+    ''' <summary>A form's control (a Friend member) by its name.</summary>
+    Friend Function Member(target As Object, name As String) As Object
+        Return target.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(target)
+    End Function
+
     ''' <summary>The private field of a form.</summary>
     Friend Function Field(target As Object, name As String) As Object
         Return target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(target)
