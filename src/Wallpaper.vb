@@ -29,6 +29,8 @@ Namespace Global.PrineRa.Win32
                 PrineRa.Calendar_5.Win32.Messages.SystemParametersInfo(PrineRa.Calendar_5.Win32.Messages.SPI_SETDESKWALLPAPER, 0, bitmapPath, _
                     PrineRa.Calendar_5.Win32.Messages.SPIF_UPDATEINIFILE Or PrineRa.Calendar_5.Win32.Messages.SPIF_SENDWININICHANGE)
             Catch ex As DllNotFoundException
+            Catch ex As EntryPointNotFoundException
+                ' Mono maps user32.dll to a library that has no SystemParametersInfo.
             End Try
         End Sub
     End Class

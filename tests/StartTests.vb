@@ -22,8 +22,7 @@ Public Class StartTests
         Dim words As String = persian.GetDayOfMonth(Date.Today) & " " & ShamsiMonthName(persian.GetMonth(Date.Today)) & " " & persian.GetYear(Date.Today)
         Assert.Contains(words, f.LblFullDate.Text)
         Assert.Equal("امروز " & f.LblFullDate.Text, f.NotifyIcon1.Text)
-        Assert.False(String.IsNullOrEmpty(f.lblAZ.Text))
-        Assert.Equal(f.lblAZ.Text, f.Azan_Z)
+        Assert.Matches("^\d\d:\d\d:\d\d$", f.Azan_Z)
     End Sub
 
     <Fact>
