@@ -35,6 +35,10 @@ Partial Public Class FrmMain
         Return lines
     End Function
 
+    Private Shared Sub CheckOne(ByVal index As Integer, ByVal ParamArray buttons() As RadioButton)
+        buttons(index).Checked = True
+    End Sub
+
     ''' <summary>
     ''' Fills the today view, the tomorrow panel, the top panel and the tray's date captions, and
     ''' brings the saved settings, the wallpaper list and the alerts into their controls.
@@ -66,20 +70,10 @@ Partial Public Class FrmMain
         ToolStripMenuItem11.Text = LblFullDate.Text & " برابر با " & LblGHDate.Text & " و " & LblMiladiDate.Text
         NotifyIcon1.Text = "امروز " & LblFullDate.Text
 
-        RadioBtn_ShowBallon1.Checked = (My.Settings.ShowBallon = 1)
-        RadioBtn_ShowBallon2.Checked = (My.Settings.ShowBallon = 2)
-        RadioIcon_Day.Checked = (My.Settings.NotifyIcon = 0)
-        RadioIcon_WDay.Checked = (My.Settings.NotifyIcon = 1)
-        RadioIcon_Hybrid.Checked = (My.Settings.NotifyIcon = 2)
-        Dim iconDay As Integer = My.Settings.IconDay, iconWDay As Integer = My.Settings.IconWDay
-        RadioBtn_Notify1.Checked = (iconDay = 0)
-        RadioBtn_Notify2.Checked = (iconDay = 1)
-        RadioBtn_Notify3.Checked = (iconDay = 2)
-        RadioBtn_Notify4.Checked = (iconWDay = 0)
-        RadioBtn_Notify5.Checked = (iconWDay = 1)
-        RadioBtn_Notify6.Checked = (iconWDay = 2)
-        My.Settings.IconDay = iconDay
-        My.Settings.IconWDay = iconWDay
+        If My.Settings.ShowBallon = 2 Then RadioBtn_ShowBallon2.Checked = True Else RadioBtn_ShowBallon1.Checked = True
+        CheckOne(My.Settings.NotifyIcon, RadioIcon_Day, RadioIcon_WDay, RadioIcon_Hybrid)
+        CheckOne(My.Settings.IconDay, RadioBtn_Notify1, RadioBtn_Notify2, RadioBtn_Notify3)
+        CheckOne(My.Settings.IconWDay, RadioBtn_Notify4, RadioBtn_Notify5, RadioBtn_Notify6)
         ChkPicMEnable.Checked = My.Settings.EnabledPicM
         ChkPicMRandom.Checked = My.Settings.EnabledRandom
         UpdateSettingsGroup()
