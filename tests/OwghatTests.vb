@@ -66,4 +66,35 @@ Public Class OwghatTests
         Assert.Empty(X_Name_City)
     End Sub
 
+    <Fact>
+    Public Sub BtnSave_keeps_the_city_and_its_azan_time_opens_FrmPlayAzan()
+        Dim f As FrmMain = StartTests.Started()
+        f.Cmbprovince.SelectedIndex = 7
+        f.Cmbcitys.SelectedIndex = 1
+        Assert.Equal("51.65", f.Txtlongitude.Text)
+        Raise(f, "BtnMohaseb_Click")
+        Raise(f, "BtnSave_Click")
+        Assert.Equal(1, Global.PrineRa.Calendar_5.My.MySettings.Default.Ow_City)
+        Assert.Equal("ورامین", f.City)
+        Assert.Equal(f.lblAZ.Text, f.Azan_Z)
+        f.chkAlarmPlay.Checked = True
+        Try
+            Dim play = Global.PrineRa.Calendar_5.My.MyProject.Forms.FrmPlayAzan
+            For attempt As Integer = 1 To 3
+                f.Azan_Z = Format(TimeOfDay, "HH:mm:ss")
+                Raise(f, "Timer1_Tick")
+                If play.Visible Then Exit For
+            Next
+            Assert.True(play.Visible)
+            Assert.Equal("اذان ظهر", play.Label1.Text)
+            Assert.Equal(f.Azan_Z, play.ReflectLBLOClock2.Text)
+            play.Hide()
+        Finally
+            f.chkAlarmPlay.Checked = False
+            f.Cmbprovince.SelectedIndex = 7
+            f.Cmbcitys.SelectedIndex = 0
+            Raise(f, "BtnSave_Click")
+        End Try
+    End Sub
+
 End Class
