@@ -99,7 +99,7 @@ Partial Class FrmAddTask
         'cmbType
         '
         Me.cmbType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbType.Items.AddRange(New Object() {"یک بار در این تاریخ و ساعت", "هر سال در این تاریخ", "هر روز در این ساعت", "هنگام اجرای برنامه"})
+        Me.cmbType.Items.AddRange(New Object() {"یک بار در این تاریخ و ساعت", "در این تاریخ، هنگام اجرای برنامه", "هر روز در این ساعت", "هنگام اجرای برنامه"})
         Me.cmbType.Location = New System.Drawing.Point(20, 102)
         Me.cmbType.Size = New System.Drawing.Size(220, 21)
         Me.cmbType.Name = "cmbType"

@@ -120,9 +120,9 @@ Partial Public Class FrmMain
 End Class
 
 ''' <summary>
-''' An alert: Type 0 once at WhenDate's date and minute, 1 on WhenDate's date, 2 daily at
-''' WhenDate's time, 3 when the program starts with -startup. Kind 0 shows it as a tray balloon,
-''' 1 as a message.
+''' An alert: Type 0 once at WhenDate's date and minute, 1 when the program starts with
+''' -startup on WhenDate's date, 2 daily at WhenDate's time, 3 whenever the program starts with
+''' -startup. Kind 0 shows it as a tray balloon, 1 as a message.
 ''' </summary>
 Public Class TaskItem
     Public Property Name As String = ""
@@ -135,8 +135,10 @@ Public Class TaskItem
     ''' <summary>The time column of lsvTasks.</summary>
     Public Function WhenText() As String
         Select Case Type
-            Case 0, 1
+            Case 0
                 Return M2S(WhenDate) & " " & Format(WhenDate, "HH:mm")
+            Case 1
+                Return M2S(WhenDate)
             Case 2
                 Return "هر روز " & Format(WhenDate, "HH:mm")
             Case Else
