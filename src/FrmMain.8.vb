@@ -19,10 +19,9 @@ Partial Public Class FrmMain
         Return day.Day & " " & MiladiMonthName(day.Month) & " " & day.Year
     End Function
 
-    ''' <summary>Fills one day's panel (today or tomorrow) and returns its events, one a line.</summary>
-    Private Function ShowDay(ByVal day As Date, ByVal full As Label, ByVal shamsi As Label, ByVal ghamari As Label, ByVal miladi As Label, _
+    ''' <summary>Fills one day's panel (today or tomorrow) from its events (DayEvents) and returns them, one a line.</summary>
+    Private Function ShowDay(ByVal day As Date, ByVal found() As String, ByVal full As Label, ByVal shamsi As Label, ByVal ghamari As Label, ByVal miladi As Label, _
                              ByVal events As Label, ByVal count As Label, ByVal zekrLabel As Label, ByVal holidayPicture As PictureBox) As String
-        Dim found() As String = DayEvents(day)
         full.Text = FullShamsi(day)
         shamsi.Text = M2S(day)
         ghamari.Text = FullGhamari(day)
@@ -45,8 +44,8 @@ Partial Public Class FrmMain
     ''' </summary>
     Public Sub Load_Form()
         ReadTodayEvents(Date.Today)
-        ShowDay(Date.Today.AddDays(1), LblFullSH_Tom, LblSH_Tom, LblGH_Tom, LblMiladi_Tom, LblEvent_Tom, Lbl_N_Tom, LblZekr_Tom, Pic_Holiday_Tom)
-        ShowDay(Date.Today, LblFullDate, LblSHDate, LblGHDate, LblMiladiDate, LblEvent, Lbl_N, LblZekr, Pic_Holiday)
+        ShowDay(Date.Today.AddDays(1), DayEvents(Date.Today.AddDays(1)), LblFullSH_Tom, LblSH_Tom, LblGH_Tom, LblMiladi_Tom, LblEvent_Tom, Lbl_N_Tom, LblZekr_Tom, Pic_Holiday_Tom)
+        ShowDay(Date.Today, {SH, GH, M, HolidayToday.ToString()}, LblFullDate, LblSHDate, LblGHDate, LblMiladiDate, LblEvent, Lbl_N, LblZekr, Pic_Holiday)
         LblKabise.Text = "سال " & Shamsi_Year & If(New Globalization.PersianCalendar().IsLeapYear(Shamsi_Year), " کبیسه است", " کبیسه نیست")
         Lbl_SH.Text = Shamsi_Day & "/" & Shamsi_Month
         Lbl_GH.Text = M2G(Date.Today).Substring(5)
