@@ -84,6 +84,13 @@ Partial Public Class FrmMain
         Me.LblBack_Diffrent.Name = "LblBack_Diffrent"
         Me.LblBack_Diffrent.Size = New System.Drawing.Size(491, 329)
         '
+        'LblGHDate, LblMiladiDate, LblMiladi_Tom: Mono does not mirror a right-to-left label's
+        'alignment as Windows does, so their text is put on the left, clear of the event pictures
+        '
+        Me.LblGHDate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LblMiladiDate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LblMiladi_Tom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
         'LblNotify
         '
         Me.LblNotify.AutoSize = True
@@ -240,8 +247,7 @@ Partial Public Class FrmMain
         '
         'FrmMain
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(498, 506)
         Me.Controls.Add(Me.GroupBox_Calendar)
         Me.Controls.Add(Me.GroupBox_Search)
