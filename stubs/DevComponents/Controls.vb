@@ -112,7 +112,7 @@ End Class
 Public Class SuperTabControl
     Inherits Panel
     Implements ISupportInitialize
-    Private ReadOnly Strip As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
+    Private ReadOnly Strip As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .WrapContents = False}
     Public ReadOnly Property Tabs As ItemCollection
     Public ReadOnly Property ControlBox As New SuperTabControlBox
     Public Property AntiAlias As Boolean

@@ -229,7 +229,7 @@ Public Class SuperTabItem
     Friend Event Selected(item As SuperTabItem)
 
     Public Sub New()
-        MyBase.New(New Button With {.AutoSize = True})
+        MyBase.New(New Button With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = Padding.Empty})
         AddHandler View.Click, Sub() RaiseEvent Selected(Me)
     End Sub
 End Class
