@@ -13,13 +13,14 @@ Partial Public Class FrmMonthCal
         Next
     End Sub
 
-    ''' <summary>The month view on the left, today's face beside it and the month and year pickers below.</summary>
+    ''' <summary>The month view on the left, today's face beside it with the way back to today under it, and the month and year pickers below.</summary>
     Public Sub Location_Control()
         Panel1.Location = New Point(136, 0)
         RibbonMonth.Location = New Point(0, 150)
         RibbonYear.Location = New Point(0, 150)
         BtnClose.Location = New Point(Panel1.Right - BtnClose.Width - 2, Panel1.Bottom - BtnClose.Height - 2)
         BtnClose.BringToFront()
+        Button1.Location = New Point(Panel1.Right - Button1.Width, Panel1.Bottom + 4)
         ClientSize = New Size(LblBack.Width, LblBack.Height)
     End Sub
 
