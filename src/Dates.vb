@@ -8,12 +8,36 @@ Public Module Dates
     Private ReadOnly Persian As New Globalization.PersianCalendar
     Private ReadOnly Hijri As New Globalization.HijriCalendar
 
-    ' Today, read when the program starts; Timer1 restarts the program at midnight.
-    Public Shamsi_Year As Integer = Persian.GetYear(Date.Today)
-    Public Shamsi_Month As Integer = Persian.GetMonth(Date.Today)
-    Public Shamsi_Day As Integer = Persian.GetDayOfMonth(Date.Today)
-    Public ShamsiWeekDay As Integer = Weekday(Date.Today)
-    Public SHamsiDate As String = M2S(Date.Today)
+    ' Today, read anew each time, so Timer1's rebuild at midnight gives the new day.
+    Public ReadOnly Property Shamsi_Year As Integer
+        Get
+            Return Persian.GetYear(Date.Today)
+        End Get
+    End Property
+
+    Public ReadOnly Property Shamsi_Month As Integer
+        Get
+            Return Persian.GetMonth(Date.Today)
+        End Get
+    End Property
+
+    Public ReadOnly Property Shamsi_Day As Integer
+        Get
+            Return Persian.GetDayOfMonth(Date.Today)
+        End Get
+    End Property
+
+    Public ReadOnly Property ShamsiWeekDay As Integer
+        Get
+            Return Weekday(Date.Today)
+        End Get
+    End Property
+
+    Public ReadOnly Property SHamsiDate As String
+        Get
+            Return M2S(Date.Today)
+        End Get
+    End Property
 
     ' Indexed by Weekday(date): 1 is Sunday, 7 is Saturday.
     Public ShamsiWeekDayName() As String = {"", "یکشنبه", "دوشنبه", "سه شنبه", "چهارشنبه", "پنجشنبه", "جمعه", "شنبه"}

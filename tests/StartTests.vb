@@ -26,6 +26,32 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub The_midnight_rebuild_gives_the_tray_and_the_today_view_the_new_day()
+        ' The clock is moved to another day by the time zone, and Timer1's midnight steps are run.
+        Dim f As FrmMain = Started()
+        Dim zone As String = Environment.GetEnvironmentVariable("TZ"), today As Date = Date.Today
+        Try
+            For Each other As String In {"Etc/GMT-14", "Etc/GMT+12"}
+                Environment.SetEnvironmentVariable("TZ", other)
+                TimeZoneInfo.ClearCachedData()
+                If Date.Today <> today Then Exit For
+            Next
+            Raise(f, "FrmMain_Load")
+            f.Lbl_Notify.Text = "0"
+            Raise(f, "Timer1_Tick")
+            Assert.Equal(M2S(Date.Today), f.ToolStripMenuItem2.Text)
+            Assert.Equal(ShamsiWeekDayName(Weekday(Date.Today)), f.ToolStripMenuItem8.Text)
+            Assert.Equal(New Globalization.PersianCalendar().GetDayOfMonth(Date.Today) & " " & ShamsiMonthName(New Globalization.PersianCalendar().GetMonth(Date.Today)), f.ToolStripMenuItem9.Text)
+            Assert.Equal(M2S(Date.Today), f.LblSHDate.Text)
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+            Raise(f, "FrmMain_Load")
+        End Try
+        Assert.Equal(M2S(today), f.ToolStripMenuItem2.Text)
+    End Sub
+
+    <Fact>
     Public Sub Each_view_switcher_leaves_only_its_own_view_visible()
         Dim f As FrmMain = Started()
         Dim views As New Dictionary(Of Action, GroupBox) From {
