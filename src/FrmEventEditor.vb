@@ -284,8 +284,8 @@ Public Class FrmEventEditor
     End Sub
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' If nothing is loaded, the "load an event list" message wins over the generic one. The
-        ' event text is not checked and may be saved empty.
-        If cmbDays.SelectedIndex < 0 Or TxtMonth.Text = Nothing Or TxtHoliday.Text = Nothing Or TxtDate.Text = Nothing Or TxtImage.Text = Nothing Then
+        ' event text is not checked and may be saved empty; the holiday only where the list has one.
+        If cmbDays.SelectedIndex < 0 Or TxtMonth.Text = Nothing Or (TxtHoliday.Enabled And TxtHoliday.Text = Nothing) Or TxtDate.Text = Nothing Or TxtImage.Text = Nothing Then
             If CmbLoad.SelectedIndex < 0 Then
                 MsgBox("یکی از رخداد ها را بارگزاری کنید!", MsgBoxStyle.Exclamation, "Error")
                 Exit Sub

@@ -34,7 +34,7 @@ Public Class EditorTests
                 Dim editor As New FrmEventEditor
                 editor.Show()
                 Try
-                    For list As Integer = 0 To 3
+                    For Each list As Integer In {2, 0, 1, 3}
                         editor.CmbLoad.SelectedIndex = list
                         Assert.Equal(If(list = 1, 360, 366), editor.StList.Items.Count)
                         editor.StList.Items(40).Selected = True
