@@ -102,8 +102,9 @@ Partial Public Class FrmMain
         My.Settings.Save()
     End Sub
 
+    ''' <summary>The stored password's text passes; while none is stored, the lock lets any entry in.</summary>
     Public Function PasswordVerification(ByVal password As String) As Boolean
-        Return password <> "" AndAlso My.Settings.Password <> "" AndAlso Hash(password) = My.Settings.Password
+        Return My.Settings.Password = "" OrElse (password <> "" AndAlso Hash(password) = My.Settings.Password)
     End Function
 
     ''' <summary>Brings the password controls in line with My.Settings.PasswordType.</summary>

@@ -60,7 +60,16 @@ Public Class AlertsTests
         Finally
             f.SetPassword("")
         End Try
-        Assert.False(f.PasswordVerification("Sesame-1405"))
+        ' The password option chosen but none set: the lock lets the user in.
+        f.Show()
+        f.M_Alert()
+        f.rdbPasswordAnything.Checked = True
+        f.Allowed = False
+        Raise(f, "BubbleBtn_Alert_Click")
+        Assert.True(f.PanelEx_PassAlert.Visible)
+        Raise(f, "btnVerification_Click")
+        Assert.False(f.PanelEx_PassAlert.Visible)
+        f.rdbPasswordNo.Checked = True
     End Sub
 
 End Class
