@@ -489,6 +489,7 @@ l:
         GroupP_ShowBallon.Visible = False
         GroupP_NotifyIcon.Visible = False
         GroupP_MonthCall.Visible = True
+        GroupP_Startup.Visible = False
     End Sub
     Private Sub تنظیمماهقمریToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تنظیمماهقمریToolStripMenuItem.Click
         Me.Show()

@@ -49,6 +49,10 @@ Partial Public Class FrmMain
         LblKabise.Text = "سال " & Shamsi_Year & If(New Globalization.PersianCalendar().IsLeapYear(Shamsi_Year), " کبیسه است", " کبیسه نیست")
         Lbl_SH.Text = Shamsi_Day & "/" & Shamsi_Month
         Lbl_GH.Text = M2G(Date.Today).Substring(5)
+        Dim lunar() As String = M2G(Date.Today).Split("/"c)
+        TxtYearGH.Text = lunar(0)
+        TxtMonthGh.Text = lunar(1)
+        TxtDayGh.Text = lunar(2)
         Lbl_M.Text = Date.Today.Day & "/" & Date.Today.Month
 
         LblAnimal_Up.Text = "سالِ " & AnimalNames(Shamsi_Year)

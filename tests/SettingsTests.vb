@@ -64,6 +64,38 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub The_first_save_of_a_new_user_keeps_the_shipped_defaults()
+        ' As on a first start: TxtSetting_GH saves before the other settings are read, and no settings file exists yet.
+        Dim s As New Global.PrineRa.Calendar_5.My.MySettings
+        s.Value_Day = s.Value_Day
+        s.Save()
+        Dim config As String = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).OrderBy(AddressOf File.GetLastWriteTimeUtc).Last()
+        Dim saved As Byte() = File.ReadAllBytes(config)
+        Try
+            File.Delete(config)
+            Dim first As New Global.PrineRa.Calendar_5.My.MySettings
+            first.Value_Day = "0"
+            first.Save()
+            Dim again As New Global.PrineRa.Calendar_5.My.MySettings
+            Assert.Equal("50", again.TimeBallon)
+            Assert.Equal(1, again.ShowBallon)
+        Finally
+            File.WriteAllBytes(config, saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Each_settings_group_shows_alone()
+        Dim f As FrmMain = StartTests.Started()
+        f.M_Diffrent()
+        Raise(f, "BtnItem_Startup_Click")
+        Assert.True(f.GroupP_Startup.Visible)
+        Raise(f, "تقویمماهانهToolStripMenuItem1_Click")
+        Assert.True(f.GroupP_MonthCall.Visible)
+        Assert.False(f.GroupP_Startup.Visible)
+    End Sub
+
+    <Fact>
     Public Sub The_lunar_setting_moves_the_lunar_date_from_its_controls()
         Dim f As FrmMain = StartTests.Started()
         Dim s = Global.PrineRa.Calendar_5.My.MySettings.Default
@@ -76,6 +108,8 @@ Public Class SettingsTests
                 f.TxtSetting_GH.Text = "1"
                 Assert.True(s.Radio_AddDay)
                 Assert.Equal(plain, M2G(Date.Today))
+                f.Load_Form()
+                Assert.Equal(plain, f.TxtYearGH.Text & "/" & f.TxtMonthGh.Text & "/" & f.TxtDayGh.Text)
                 f.RadioBtn_ReduceDay.Checked = True
                 Assert.True(s.Radio_ReduceDay)
                 Assert.Equal(plainToday, M2G(Date.Today.AddDays(1)))

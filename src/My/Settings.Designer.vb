@@ -14,6 +14,17 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>
+        ''' Gives every setting the value it reads before anything saves them: Mono writes a setting
+        ''' that still stands at its shipped default as empty, which would lose that default on the
+        ''' first start.
+        ''' </summary>
+        Public Sub New()
+            For Each setting As Global.System.Configuration.SettingsProperty In Properties
+                Me(setting.Name) = Me(setting.Name)
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("False")> _
         Public Property ShowMonthCAl() As Boolean
