@@ -42,9 +42,9 @@ Partial Public Class FrmMain
     Private Sub lvWallPapers_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvWallPapers.DragEnter
         Dim lvi As New ListViewItem
         e.Effect = DragDropEffects.All
-        ' FileNameW is the Unicode file-drop format. Each file becomes a row with name, style
+        ' FileDrop holds the dropped files' paths. Each file becomes a row with name, style
         ' "Stretched", full path and "False".
-        Dim obj As Object = e.Data.GetData("FileNameW", True)
+        Dim obj As Object = e.Data.GetData(DataFormats.FileDrop, True)
         For Each strFileName As String In DirectCast(obj, String())
             Dim myF As New FileInfo(strFileName)
             lvi = New ListViewItem(myF.Name)
@@ -278,6 +278,12 @@ Partial Public Class FrmMain
                 ' it is 0, and the count check below skips it.
                 Dim value As Integer = CInt(Int((MaxRan + 1) * Rnd()))
                 If lvWallPapers.Items.Count <> 0 Then
+                    ' Without ChkPicMRandom the rows are taken in order, from the row after the current
+                    ' one ("True" in column 3); the row set becomes the current one.
+                    If Not ChkPicMRandom.Checked Then value = (lvWallPapers.Items.Cast(Of ListViewItem).ToList().FindIndex(Function(r) r.SubItems(3).Text = "True") + 1) Mod lvWallPapers.Items.Count
+                    For Each row As ListViewItem In lvWallPapers.Items
+                        row.SubItems(3).Text = (row.Index = value).ToString()
+                    Next
                     lvWallPapers.Focus()
                     lvWallPapers.Items(value).Selected = True
                     PicDesk.Image = Image.FromFile(lvWallPapers.Items(value).SubItems(2).Text)

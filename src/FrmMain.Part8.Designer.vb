@@ -241,6 +241,13 @@ Partial Public Class FrmMain
         '
         Me.cbListViewCombo.Items.AddRange(New Object() {"Centered", "Tiled", "Stretched"})
         '
+        'lvWallPapers: a row's file name, style, full path and whether it is the current wallpaper
+        '
+        Me.lvWallPapers.Columns.AddRange(New System.Windows.Forms.ColumnHeader() { _
+            New System.Windows.Forms.ColumnHeader With {.Text = "نام تصویر", .Width = 80}, New System.Windows.Forms.ColumnHeader With {.Text = "حالت", .Width = 88}, _
+            New System.Windows.Forms.ColumnHeader With {.Text = "مسیر", .Width = 85}, New System.Windows.Forms.ColumnHeader With {.Text = "جاری", .Width = 40}})
+        Me.lvWallPapers.View = System.Windows.Forms.View.Details
+        '
         'Timer3
         '
         Me.Timer3.Interval = 1000

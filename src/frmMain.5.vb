@@ -434,6 +434,7 @@ ErrorTrap:
     Private Sub ExpandablePanel1_ExpandedChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.ExpandedChangeEventArgs) Handles ExpandablePanel1.ExpandedChanged
         If e.NewExpandedValue = True Then
             ListView_thumb.Items.Clear()
+            ImageList1.Images.Clear()
             ListView_thumb.LargeImageList = ImageList1
             frmprogress = New FrmProgress
             frmprogress.Maximum = lvWallPapers.Items.Count

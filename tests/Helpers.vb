@@ -12,10 +12,10 @@ Friend Module Helpers
         End Try
     End Sub
 
-    ''' <summary>Runs a form's private event handler as its control would.</summary>
-    Friend Sub Raise(target As Object, handler As String, Optional sender As Object = Nothing)
+    ''' <summary>Runs a form's private event handler as its control would, with empty event arguments unless given.</summary>
+    Friend Sub Raise(target As Object, handler As String, Optional sender As Object = Nothing, Optional args As Object = Nothing)
         Dim method = target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
-        Dim args As Object = Activator.CreateInstance(method.GetParameters()(1).ParameterType)
+        If args Is Nothing Then args = Activator.CreateInstance(method.GetParameters()(1).ParameterType)
         method.Invoke(target, {sender, args})
     End Sub
 
