@@ -340,10 +340,8 @@ l:
     End Sub
     Private Sub BubbleBtn_Alert_Click(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.ClickEventArgs) Handles BubbleBtn_Alert.Click
         M_Alert()
-        ' And binds tighter than Or, so this reads (PasswordType = 1 And Not Allowed) Or
-        ' AlertPass. While AlertPass is True, the lock panel is shown even after a successful
-        ' verification.
-        If My.Settings.PasswordType = 1 And Allowed = False Or My.Settings.AlertPass = True Then
+        ' The lock panel shows while a password is asked for and not yet given.
+        If (My.Settings.PasswordType = 1 Or My.Settings.AlertPass = True) And Allowed = False Then
             PanelEx_PassAlert.Visible = True
         Else
             PanelEx_PassAlert.Visible = False

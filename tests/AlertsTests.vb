@@ -69,6 +69,13 @@ Public Class AlertsTests
         Assert.True(f.PanelEx_PassAlert.Visible)
         Raise(f, "btnVerification_Click")
         Assert.False(f.PanelEx_PassAlert.Visible)
+        ' Once let in, a password that is kept (AlertPass) asks no more.
+        Global.PrineRa.Calendar_5.My.MySettings.Default.AlertPass = True
+        Raise(f, "BubbleBtn_Alert_Click")
+        Assert.False(f.PanelEx_PassAlert.Visible)
+        f.Allowed = False
+        Raise(f, "BubbleBtn_Alert_Click")
+        Assert.True(f.PanelEx_PassAlert.Visible)
         f.rdbPasswordNo.Checked = True
     End Sub
 
