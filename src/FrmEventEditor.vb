@@ -260,9 +260,12 @@ Public Class FrmEventEditor
             ' image is kept.
             If b.Width = 48 And b.Height = 48 Then
                 TxtImage.Text = "\Images\" & System.IO.Path.GetFileName(OpenFileDialog1.FileName)
-                PicEvent.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' The saved path points into the Images folder, so a picture from elsewhere is copied there.
+                If Not IO.File.Exists(Application.StartupPath & TxtImage.Text) Then IO.File.Copy(OpenFileDialog1.FileName, Application.StartupPath & TxtImage.Text)
+                PicEvent.Image = b
             Else
                 MsgBox("اندازه تصویر برابر 48 در 48 نیست!" & vbNewLine & "اندازه تصویر :" & vbNewLine & b.Width & " x " & b.Height, MsgBoxStyle.Exclamation, "Error")
+                b.Dispose()
                 Exit Sub
             End If
         End If
@@ -285,7 +288,8 @@ Public Class FrmEventEditor
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' If nothing is loaded, the "load an event list" message wins over the generic one. The
         ' event text is not checked and may be saved empty; the holiday only where the list has one.
-        If cmbDays.SelectedIndex < 0 Or TxtMonth.Text = Nothing Or (TxtHoliday.Enabled And TxtHoliday.Text = Nothing) Or TxtDate.Text = Nothing Or TxtImage.Text = Nothing Then
+        ' The entry saved is the focused row's, so one must be focused.
+        If StList.FocusedItem Is Nothing Or cmbDays.SelectedIndex < 0 Or TxtMonth.Text = Nothing Or (TxtHoliday.Enabled And TxtHoliday.Text = Nothing) Or TxtDate.Text = Nothing Or TxtImage.Text = Nothing Then
             If CmbLoad.SelectedIndex < 0 Then
                 MsgBox("یکی از رخداد ها را بارگزاری کنید!", MsgBoxStyle.Exclamation, "Error")
                 Exit Sub
