@@ -202,9 +202,7 @@ Partial Module Functions_Sub
         '--Hour As
         If FrmMain.Chk1Clock.Checked = True Then
             ' The day tests use cmbDays.SelectedIndex, which is zero-based, so "< 13" covers the
-            ' first thirteen days. In month index 9, day index 14 meets neither "< 14" nor "> 14",
-            ' so it takes the final Else and subtracts 9 minutes. Month index 4 from day index 13
-            ' on also takes that Else.
+            ' first thirteen days. Month index 4 from day index 13 on takes the final Else.
             If FrmMain.cmbMonth.SelectedIndex = 4 And FrmMain.cmbDays.SelectedIndex < 13 Then
                 Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay - Min_7.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
@@ -213,7 +211,7 @@ Partial Module Functions_Sub
                 Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay - Min_3.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
-            ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > 14 Then
+            ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > 13 Then
                 '--Mah Ramadhan Roza--\\
                 Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
@@ -262,7 +260,7 @@ Partial Module Functions_Sub
                 Time_Befor_Calc = Hour_Half_2.TimeOfDay - Min_3.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
-            ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > 14 Then
+            ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > 13 Then
                 '--Mah Ramadhan Roza--\\
                 Time_Befor_Calc = Hour_Half_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)

@@ -47,6 +47,18 @@ Public Class OwghatTests
         Assert.InRange((tehran - TimeSpan.Parse(f.lblAZ.Text)).TotalMinutes, 32.4, 33.4)
         Assert.True(TimeSpan.Parse(f.lblAS.Text) < TimeSpan.Parse(f.lblTKh.Text))
         Assert.True(TimeSpan.Parse(f.lblGhKh.Text) < TimeSpan.Parse(f.lblAM.Text))
+        ' Month index 9: day index 14 takes the offset of the days after it.
+        f.cmbMonth.SelectedIndex = 9
+        For Each clock As Boolean In {False, True}
+            f.Chk1Clock.Checked = clock
+            f.cmbDays.SelectedIndex = 15
+            Calcute_Owghat()
+            Dim next_day As String = f.lblTKh.Text
+            f.cmbDays.SelectedIndex = 14
+            Calcute_Owghat()
+            Near(next_day, f.lblTKh.Text)
+        Next
+        f.Chk1Clock.Checked = False
     End Sub
 
     <Fact>
