@@ -13,6 +13,7 @@ Partial Public Class FrmMain
             Try
                 ImageList1.Images.Add(Image.FromFile(lvi.SubItems(2).Text))
             Catch
+                ImageList1.Images.Add(New Bitmap(1, 1))
             End Try
             frmprogress.Value = ListView_thumb.Items.Count
             ' Progress is set before the check, and the loop stops once the progress form has been
@@ -22,7 +23,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub ListView_thumb_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView_thumb.KeyDown
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete And ListView_thumb.SelectedIndices.Count > 0 Then
             If MessageBox.Show("آيا مي خواهيد تصویر مورد نظر را حذف کنی؟" & vbCrLf & ListView_thumb.Items(ListView_thumb.SelectedIndices(0)).Text + vbCrLf & ListView_thumb.Items(ListView_thumb.SelectedIndices(0)).ToolTipText, "PrineRa Calendar", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign) = Windows.Forms.DialogResult.Yes Then
                 ' Both lists are removed at the same index, which keeps lvWallPapers and
                 ' ListView_thumb in parallel order.
@@ -40,8 +41,12 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub lvWallPapers_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvWallPapers.DragEnter
+        ' Only files may be dropped; their rows are added on the drop.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.All
+    End Sub
+
+    Private Sub lvWallPapers_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvWallPapers.DragDrop
         Dim lvi As New ListViewItem
-        e.Effect = DragDropEffects.All
         ' FileDrop holds the dropped files' paths. Each file becomes a row with name, style
         ' "Stretched", full path and "False".
         Dim obj As Object = e.Data.GetData(DataFormats.FileDrop, True)
@@ -58,6 +63,8 @@ Partial Public Class FrmMain
 
 
     Private Sub lvWallPapers_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvWallPapers.MouseUp
+        ' A row whose file is gone or is no picture skips the previews and still gets the combo.
+        On Error Resume Next
         lvItem = lvWallPapers.GetItemAt(e.X, e.Y)
         If Not lvItem Is Nothing Then
             Dim bound As Rectangle = lvItem.Bounds

@@ -149,6 +149,8 @@ ErrorHandler:
             fsStream.Close()
         Catch ex As Exception
             MessageBox.Show("تنظیمات شما ذخیره نشد", "مدیریت کاغذدیواری", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            fsStream.Close()
         End Try
     End Sub
 

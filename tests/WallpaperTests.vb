@@ -68,8 +68,16 @@ Public Class WallpaperTests
                 f.lvWallPapers.Items.Clear()
                 Dim drop As New DataObject(DataFormats.FileDrop, pictures.Take(2).ToArray())
                 drop.SetData("FileNameW", pictures(0))
-                Raise(f, "lvWallPapers_DragEnter", f.lvWallPapers, New DragEventArgs(drop, 0, 0, 0, DragDropEffects.All, DragDropEffects.None))
-                Raise(f, "lvWallPapers_DragEnter", f.lvWallPapers, New DragEventArgs(New DataObject(DataFormats.FileDrop, {pictures(2)}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None))
+                ' A drag that enters and is not dropped adds nothing; text may not be dropped.
+                Dim enter As New DragEventArgs(drop, 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+                Raise(f, "lvWallPapers_DragEnter", f.lvWallPapers, enter)
+                Assert.Equal(DragDropEffects.All, enter.Effect)
+                Dim text As New DragEventArgs(New DataObject(DataFormats.Text, "متن"), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+                Raise(f, "lvWallPapers_DragEnter", f.lvWallPapers, text)
+                Assert.Equal(DragDropEffects.None, text.Effect)
+                Assert.Equal(0, f.lvWallPapers.Items.Count)
+                Raise(f, "lvWallPapers_DragDrop", f.lvWallPapers, New DragEventArgs(drop, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+                Raise(f, "lvWallPapers_DragDrop", f.lvWallPapers, New DragEventArgs(New DataObject(DataFormats.FileDrop, {pictures(2)}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
                 Assert.Equal(pictures, f.lvWallPapers.Items.Cast(Of ListViewItem).Select(Function(r) r.SubItems(2).Text).ToArray())
                 Application.DoEvents()
 
@@ -102,6 +110,18 @@ Public Class WallpaperTests
                 f.ExpandablePanel1.Expanded = False
                 Dim thumbs = f.ListView_thumb.Items.Cast(Of ListViewItem).Select(Function(t) CType(f.ImageList1.Images(t.ImageIndex), Bitmap).GetPixel(64, 64).ToArgb())
                 Assert.Equal({Color.Lime.ToArgb(), Color.Blue.ToArgb()}, thumbs.ToArray())
+                f.ListView_thumb.SelectedIndices.Clear()
+                Raise(f, "ListView_thumb_KeyDown", f.ListView_thumb, New KeyEventArgs(Keys.Delete))
+                Assert.Equal(2, f.lvWallPapers.Items.Count)
+
+                ' A row whose file is gone still gets the style combo.
+                f.cbListViewCombo.Visible = False
+                f.lvWallPapers.Items.Add(New ListViewItem({"gone.jpg", "Centered", Path.Combine(Application.StartupPath, "gone.jpg"), "False"}))
+                Application.DoEvents()
+                row = f.lvWallPapers.Items(2).Bounds
+                Raise(f, "lvWallPapers_MouseUp", f.lvWallPapers, New MouseEventArgs(MouseButtons.Left, 1, row.X + 100, row.Y + 2, 0))
+                Assert.True(f.cbListViewCombo.Visible)
+                Assert.Equal("Centered", f.cbListViewCombo.Text)
             End Sub)
         For Each picture As String In pictures
             File.Delete(picture)
