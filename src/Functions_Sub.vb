@@ -128,7 +128,7 @@ Partial Module Functions_Sub
                 'div
             Case "30"           'kilo moraba- holang'
                 ' هولانگ ==> کیلومتر مربع'
-                ziabsh = 4014459600
+                ziabsh = 4014489600
             Case "31"           'kilo moraba- foot moraba'
                 ' فوت مربع ==> کیلومتر مربع'
                 ziabsh = 27878400
@@ -136,7 +136,7 @@ Partial Module Functions_Sub
                 ' متر مربع ==> کیلومتر مربع'
                 ziabsh = 3097600
             ' Single holds about seven significant digits, so large factors are stored rounded,
-            ' not as written. For example, 4014459600 in Case "30" is held as 4014459648.
+            ' not as written. For example, 25899880000 in Case "34" is held as 25899880448.
             Case "34"           'kilo moraba- sSen moraba'
                 ' سانتیمتر مربع ==> کیلومتر مربع'
                 ziabsh = 25899880000

@@ -160,14 +160,15 @@ Partial Public Class FrmMain
 
 #Region "Convert|Math|..."
     Private Sub BtnConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConvert.Click
-        ' With Resume Next, a conversion that throws skips only its own assignment. The output box
-        ' then keeps its old text and no error appears.
+        ' With Resume Next, a conversion that throws skips only its own assignment, and the output
+        ' box stays empty.
         On Error Resume Next
+        txtCon_Date_O.Text = ""
 
-
-        If txtCon_Date_I.Mask = "####/##/##" Then
+        If txtCon_Date_I.MaskCompleted Then
         Else
             MessageBox.Show("لطفا تاریخ را به شیوه درست درج کنید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
 
         If Radio_Of_Miladi.Checked = True And Radio_To_Shamsi.Checked = True Then
@@ -320,8 +321,8 @@ ErrorTrap:
         End Try
     End Sub
     ''' <summary>
-    ''' The flags are reset before the selection is read. With no selection, every row ends up
-    ''' "False", the Items(int1) lookup throws, and the wallpaper stays unchanged.
+    ''' The flags are reset after the selection is read. With no selection, the rows and the
+    ''' wallpaper stay unchanged.
     ''' </summary>
     Private Sub BtnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSet.Click
         Try
@@ -329,6 +330,7 @@ ErrorTrap:
             For int1 = Nothing To lvWallPapers.Items.Count - 1
                 If lvWallPapers.Items(int1).Selected Then Exit For
             Next int1
+            If int1 = lvWallPapers.Items.Count Then Exit Sub
             Dim int As Integer
             For int = Nothing To lvWallPapers.Items.Count - 1
                 lvWallPapers.Items.Item(int).SubItems(3).Text = "False"

@@ -83,6 +83,12 @@ Public Class ToolsTests
         f.txtCon_Date_I.Text = "2024/07/07"
         Raise(f, "BtnConvert_Click")
         Assert.Equal("1403/04/17", f.txtCon_Date_O.Text)
+        ' A date that is no date leaves no answer.
+        f.Radio_Of_Shamsi.Checked = True
+        f.Radio_To_Miladi.Checked = True
+        f.txtCon_Date_I.Text = "1403/13/40"
+        Raise(f, "BtnConvert_Click")
+        Assert.Equal("", f.txtCon_Date_O.Text)
 
         f.txtCon_Num2Letter_I.Text = "2050"
         Raise(f, "BtnConvert_Num_Click")
