@@ -260,8 +260,6 @@ Public Class FrmEventEditor
             ' image is kept.
             If b.Width = 48 And b.Height = 48 Then
                 TxtImage.Text = "\Images\" & System.IO.Path.GetFileName(OpenFileDialog1.FileName)
-                ' The saved path points into the Images folder, so a picture from elsewhere is copied there.
-                If Not IO.File.Exists(Application.StartupPath & TxtImage.Text) Then IO.File.Copy(OpenFileDialog1.FileName, Application.StartupPath & TxtImage.Text)
                 PicEvent.Image = b
             Else
                 MsgBox("اندازه تصویر برابر 48 در 48 نیست!" & vbNewLine & "اندازه تصویر :" & vbNewLine & b.Width & " x " & b.Height, MsgBoxStyle.Exclamation, "Error")

@@ -60,25 +60,6 @@ Public Class EditorTests
                     Assert.Null(editor.StList.FocusedItem)
                     messages = Answering(DialogResult.Yes, Sub() Raise(editor, "BtnOK_Click"))
                     Assert.Contains(messages, Function(m) m.Contains("لطفا فیلد ها را پر کنید"))
-
-                    ' A 48×48 picture chosen from another folder is copied to the Images folder the row names.
-                    Dim chosen As String = Path.Combine(Path.GetTempPath(), "رخداد48.png")
-                    Using picture As New Bitmap(48, 48)
-                        picture.Save(chosen, Imaging.ImageFormat.Png)
-                    End Using
-                    Dim dialog As Reflection.FieldInfo() = {"form", "fileNameComboBox", "openSaveButton"}.Select(Function(name) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
-                    Using timer As New Timer With {.Interval = 100}
-                        AddHandler timer.Tick, Sub()
-                                                   If Not CType(dialog(0).GetValue(editor.OpenFileDialog1), Form).Visible Then Exit Sub
-                                                   CType(dialog(1).GetValue(editor.OpenFileDialog1), ComboBox).Text = chosen
-                                                   CType(dialog(2).GetValue(editor.OpenFileDialog1), Button).PerformClick()
-                                               End Sub
-                        timer.Start()
-                        Raise(editor, "BtnPicture_Click")
-                    End Using
-                    Assert.Equal("\Images\رخداد48.png", editor.TxtImage.Text)
-                    Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Images", "رخداد48.png")))
-                    File.Delete(Path.Combine(Application.StartupPath, "Images", "رخداد48.png"))
                 Finally
                     editor.Close()
                 End Try
