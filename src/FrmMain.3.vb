@@ -905,7 +905,7 @@ Partial Public Class FrmMain
         '
         Me.lbl_Owghta_AJ.AutoSize = True
         Me.lbl_Owghta_AJ.BackColor = System.Drawing.Color.Transparent
-        Me.lbl_Owghta_AJ.Location = New System.Drawing.Point(376, 138)
+        Me.lbl_Owghta_AJ.Location = New System.Drawing.Point(376, 110)
         Me.lbl_Owghta_AJ.Name = "lbl_Owghta_AJ"
         Me.lbl_Owghta_AJ.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.lbl_Owghta_AJ.Size = New System.Drawing.Size(89, 13)
@@ -916,7 +916,7 @@ Partial Public Class FrmMain
         '
         Me.lbl_Owghta_TJ.AutoSize = True
         Me.lbl_Owghta_TJ.BackColor = System.Drawing.Color.Transparent
-        Me.lbl_Owghta_TJ.Location = New System.Drawing.Point(376, 110)
+        Me.lbl_Owghta_TJ.Location = New System.Drawing.Point(376, 138)
         Me.lbl_Owghta_TJ.Name = "lbl_Owghta_TJ"
         Me.lbl_Owghta_TJ.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.lbl_Owghta_TJ.Size = New System.Drawing.Size(83, 13)

@@ -39,6 +39,9 @@ Public Class OwghatTests
         f.Chk1Clock.Checked = False
         f.Txtlatitude.Text = "35.69"
         f.Txtlongitude.Text = "51.39"
+        ' Each box stands beside its own label: latitude (عرض) and longitude (طول).
+        Assert.Equal(f.Txtlatitude.Top, f.lbl_Owghta_AJ.Top)
+        Assert.Equal(f.Txtlongitude.Top, f.lbl_Owghta_TJ.Top)
         Calcute_Owghat()
         Dim tehran As TimeSpan = TimeSpan.Parse(f.lblAZ.Text)
         Near("12:10", f.lblAZ.Text)
