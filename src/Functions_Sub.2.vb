@@ -146,7 +146,6 @@ ErrorHandler:
 
             brWriter.Flush()
             brWriter.Close()
-            fsStream.Close()
         Catch ex As Exception
             MessageBox.Show("تنظیمات شما ذخیره نشد", "مدیریت کاغذدیواری", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
