@@ -4,7 +4,7 @@ Partial Public Class FrmMain
     ''' The last part of InitializeComponent: the items and views the other parts leave
     ''' unset, the form's top-level controls and its own properties.
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart8()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeAboutHelp()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         '
         'RibbonTabItem1

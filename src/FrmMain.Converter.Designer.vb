@@ -4,7 +4,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeConverter()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         '
         'هشدارروزانهToolStripMenuItem

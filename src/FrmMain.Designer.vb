@@ -905,12 +905,12 @@ Partial Class FrmMain
         'LblSH_Tom
         '
         Me.LblSH_Tom.BackColor = System.Drawing.Color.Transparent
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializeTodaySearchTray()
+        Me.InitializeConverter()
+        Me.InitializeGhamariWallpaper()
+        Me.InitializeInformationAlertsOwghat()
+        Me.InitializeToolsSettings()
+        Me.InitializeToolsCalculations()
+        Me.InitializeAboutHelp()
     End Sub
 End Class

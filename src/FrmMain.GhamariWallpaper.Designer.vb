@@ -4,7 +4,7 @@ Partial Public Class FrmMain
 
 #Region " وسایل مورد نظر "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeGhamariWallpaper()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         Me.LBlArea_1.Location = New System.Drawing.Point(313, 42)
         Me.LBlArea_1.Name = "LBlArea_1"

@@ -2,7 +2,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeInformationAlertsOwghat()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         '
         'PanelInfo_Messenger

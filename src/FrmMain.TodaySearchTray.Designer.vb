@@ -2,7 +2,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeTodaySearchTray()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         '
