@@ -104,7 +104,6 @@ Partial Public Class FrmMain
         Dim Mabda, Maghsad As DateTime
         Mabda = S2M(MaskedTxtMabda.Text)
         Maghsad = S2M(MaskedTxtMaghsad.Text)
-        ' Select Case
         Select Case CmbMCalculate.SelectedIndex
             Case 0
                 TxtCalculate_Result.Text = DateDiff(DateInterval.Second, Mabda, Maghsad)
@@ -134,21 +133,11 @@ Partial Public Class FrmMain
     End Sub
     Private Sub Btnt_WD_Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnt_WD_Calculate.Click
         On Error Resume Next
-        Dim Tarfi_N As New PersianCalendar
         ' The box's mask keeps its slashes in Text, so they are taken out before the compare. In
         ' Visual Basic a string compared with Nothing is equal to "", so an empty box triggers this
         ' message.
         If Trim(Replace(Txt_WD_Date.Text, "/", "")) = Nothing Then MsgBox("لطفا تاریخ را وارد نمایید", MsgBoxStyle.MsgBoxRight) : Exit Sub
         Dim G_Date As DateTime = S2M(Txt_WD_Date.Text)
-        Dim S_Date As String
-        Dim SH_Day As Integer
-        Dim SH_Month As Integer
-        Dim SH_Year As Integer
-        SH_Year = Tarfi_N.GetYear(G_Date)
-        SH_Month = Tarfi_N.GetMonth(G_Date)
-        SH_Day = Tarfi_N.GetDayOfMonth(G_Date)
-        Dim Year As Integer = Tarfi_N.GetYear(G_Date)
-        S_Date = "" & SH_Year & "/" & Format(Val(SH_Month), "00") & "/" & Format(Val(SH_Day), "00") & ""
         Lbl_WD_Resault.Text = ShamsiWeekDayName(WeekDay(G_Date))
     End Sub
 #End Region
@@ -190,7 +179,6 @@ l:
     End Sub
     Private Sub Btn_Install_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Install.Click
         On Error GoTo l
-        Dim Tarfi_N As New PersianCalendar
         Dim Instal As Date
         ' WMI reports InstallDate in CIM datetime text, which ManagementDateTimeConverter turns
         ' into a DateTime. Every returned instance overwrites both boxes, so the last one wins.

@@ -49,8 +49,7 @@ Partial Public Class FrmMain
         Dim lvi As New ListViewItem
         ' FileDrop holds the dropped files' paths. Each file becomes a row with name, style
         ' "Stretched", full path and "False".
-        Dim obj As Object = e.Data.GetData(DataFormats.FileDrop, True)
-        For Each strFileName As String In DirectCast(obj, String())
+        For Each strFileName As String In DirectCast(e.Data.GetData(DataFormats.FileDrop, True), String())
             Dim myF As New FileInfo(strFileName)
             lvi = New ListViewItem(myF.Name)
             lvi.SubItems.Add("Stretched")
@@ -96,9 +95,7 @@ Partial Public Class FrmMain
             PicDesk.Tag = lvItem.SubItems(2).Text
             ' AccessibleDescription carries the style text that PicDesk_DoubleClick reads back.
             PicDesk.AccessibleDescription = lvItem.SubItems(1).Text
-            Dim Point_Image As New Point(50, 40)
-            Dim Size_Image As New System.Drawing.Size(Point_Image)
-            BtnSet.ImageFixedSize = Size_Image
+            BtnSet.ImageFixedSize = New System.Drawing.Size(50, 40)
             BtnSet.Image = Image.FromFile(lvItem.SubItems(2).Text)
             cbListViewCombo.Visible = True
             cbListViewCombo.BringToFront()
@@ -111,9 +108,7 @@ Partial Public Class FrmMain
         ' error.
         On Error Resume Next
         If lvWallPapers.Items.Count > 0 Then
-            Dim Point_Image As New Point(50, 40)
-            Dim Size_Image As New System.Drawing.Size(Point_Image)
-            BtnSet.ImageFixedSize = Size_Image
+            BtnSet.ImageFixedSize = New System.Drawing.Size(50, 40)
             BtnSet.Image = Image.FromFile(lvWallPapers.FocusedItem.SubItems(2).Text)
             PicDesk.Image = Image.FromFile(lvWallPapers.FocusedItem.SubItems(2).Text)
             PicDesk.Tag = lvWallPapers.FocusedItem.SubItems(2).Text

@@ -4,7 +4,6 @@ Partial Module Functions_Sub
     Public myWallPaper As New Wallpaper
 
     Public Sub convertCapacity()
-        Dim TextString As String
         Dim ConvertStrMult As String
         Dim sngToConvertMult, sngMultSelect As Single
 
@@ -16,8 +15,7 @@ Partial Module Functions_Sub
         ' The lookup key joins the two list indices, so "from 0 to 2" becomes "02". A key that
         ' matches no case, such as one built from an index of -1, leaves the multiplier at 0, so
         ' the answer shown is 0.
-        TextString = Trim(Str(frmMain.cboCapacityFrom.SelectedIndex)) & Trim(Str(frmMain.cboCapacityTo.SelectedIndex))
-        ConvertStrMult = TextString
+        ConvertStrMult = Trim(Str(frmMain.cboCapacityFrom.SelectedIndex)) & Trim(Str(frmMain.cboCapacityTo.SelectedIndex))
 
         Select Case ConvertStrMult
             Case "00", "11", "22", "33"
@@ -56,15 +54,13 @@ ErrorHandler:
     End Sub
 
     Public Sub convertVolume()
-        Dim TextString As String
         Dim ConvertStrMult As String
         Dim sngToConvertMult, sngMultSelect As Single
 
         On Error GoTo ErrorHandler
 
         sngToConvertMult = frmMain.txtConvertVolume.Text
-        TextString = Trim(Str(frmMain.cboVolumeFrom.SelectedIndex)) & Trim(Str(frmMain.cboVolumeTo.SelectedIndex))
-        ConvertStrMult = TextString
+        ConvertStrMult = Trim(Str(frmMain.cboVolumeFrom.SelectedIndex)) & Trim(Str(frmMain.cboVolumeTo.SelectedIndex))
 
         Select Case ConvertStrMult
             Case "00", "11", "22", "33", "44"
