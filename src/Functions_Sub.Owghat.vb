@@ -11,36 +11,30 @@ Partial Module Functions_Sub
     ''' </summary>
     Public Sub Calcute_Owghat()
         Dim _Day As Double
-        Dim Time_04 As DateTime
         ' Convert.ToDateTime on a time-only string gives that time on the current date. Only
-        ' TimeOfDay of these values enters the sums below, so the date never affects a result. The
-        ' names do not show the sizes: Namaz_Subh_Mz is 2 minutes, Namaz_Suratein 4 and Zohrain 5.
-        ' The midnight offsets are Yeki_Namaz 15, Namaz_Jaafar 22, Namaz_Shban 26, Namaz_Khastegar
-        ' 40, Namaz_Rokoo_Sajdah 42, Namaz_Ghazawat 44 and Namaz_Jomagh 45.
+        ' TimeOfDay of these values enters the sums below, so the date never affects a result.
         Dim Hour_1 As DateTime = Convert.ToDateTime("01:00:00")
         Dim Hour_Mozin, Hour_Half_1, Azan_Zohr, True_Hour_1 As DateTime
         Dim Min_1 As DateTime = Convert.ToDateTime("00:01:00")
         Dim Min_10, Min_11 As DateTime
-        Dim Namaz_Subh_Mz As DateTime = Convert.ToDateTime("00:02:00")
+        Dim Min_2 As DateTime = Convert.ToDateTime("00:02:00")
         Dim Min_3 As DateTime = Convert.ToDateTime("00:03:00")
-        Dim Namaz_Suratein As DateTime = Convert.ToDateTime("00:04:00")
-        Dim Zohrain As DateTime = Convert.ToDateTime("00:05:00")
+        Dim Min_4 As DateTime = Convert.ToDateTime("00:04:00")
+        Dim Min_5 As DateTime = Convert.ToDateTime("00:05:00")
         Dim Min_7 As DateTime = Convert.ToDateTime("00:07:00")
         Dim Min_8 As DateTime = Convert.ToDateTime("00:08:00")
         Dim Min_9 As DateTime = Convert.ToDateTime("00:09:00")
         Min_10 = Convert.ToDateTime("00:10:00")
         Min_11 = Convert.ToDateTime("00:11:00")
         Dim Aftab, Hour_Maghreb As DateTime
-        Dim Namaz_Khastegar As DateTime = Convert.ToDateTime("00:40:00")
-        Dim Min_7_30, Yeki_Namaz As DateTime
-        Dim Namaz_Rokoo_Sajdah As DateTime = Convert.ToDateTime("00:42:00")
-        Dim Min_30 As DateTime = Convert.ToDateTime("00:30:00")
-        Dim Namaz_Jomagh As DateTime = Convert.ToDateTime("00:45:00")
-        Dim Namaz_Ghazawat As DateTime = Convert.ToDateTime("00:44:00")
-        Dim Namaz_Jaafar As DateTime = Convert.ToDateTime("00:22:00")
-        Dim Namaz_Shban As DateTime = Convert.ToDateTime("00:26:00")
-        Yeki_Namaz = Convert.ToDateTime("00:15:00")
-        Min_7_30 = Convert.ToDateTime("00:07:30")
+        Dim Min_40 As DateTime = Convert.ToDateTime("00:40:00")
+        Dim Min_15 As DateTime
+        Dim Min_42 As DateTime = Convert.ToDateTime("00:42:00")
+        Dim Min_45 As DateTime = Convert.ToDateTime("00:45:00")
+        Dim Min_44 As DateTime = Convert.ToDateTime("00:44:00")
+        Dim Min_22 As DateTime = Convert.ToDateTime("00:22:00")
+        Dim Min_26 As DateTime = Convert.ToDateTime("00:26:00")
+        Min_15 = Convert.ToDateTime("00:15:00")
         Dim Half_Night, _Half_time_, Zero_Hour, Tolo_Aftab, Hour_Time, Hour_Half_2 As DateTime
         Dim _Set, _Transit, Dip_Degree_Bala As Single
         Dim Longitude, _Latitude As Double
@@ -61,7 +55,7 @@ Partial Module Functions_Sub
         'Hour Half1
         OwghatSharee.Sun(_Month, _Day, 4, Longitude)
         Dim _Hour, _Hour_2, _Hour_Maghreb, _Hour_Mozin As Single
-        Dim Night_Length, Night_Part_1, Night_Part_2, _22, _18, Hour_Night As TimeSpan
+        Dim Night_Length, Night_Part_1, Night_Part_2, Nima_Shab_Span, Half_Time_Span, Hour_Night As TimeSpan
         Dim Half_Text As String
         Dim Time_Befor_Calc As TimeSpan
         Dim Nima_Shab_2 As DateTime
@@ -91,7 +85,7 @@ Partial Module Functions_Sub
             ' Indices 10 and 3 add nothing, indices 11, 0, 1 and 2 add 2, and all others subtract
             ' 10.
             If FrmMain.cmbMonth.SelectedIndex = 4 Then
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay - Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay - Min_4.TimeOfDay
                 ' TimeSpan.Hours discards whole days, so a shifted time past midnight wraps. For
                 ' example, 23:30:00 + 1:00:00 becomes 00:30:00. The parts are joined without zero
                 ' padding, as in "5:7:3"; Convert.ToDateTime accepts that, and Format pads it back
@@ -99,7 +93,7 @@ Partial Module Functions_Sub
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 9 Then
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay - Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay - Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
@@ -109,22 +103,22 @@ Partial Module Functions_Sub
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -139,11 +133,11 @@ Partial Module Functions_Sub
             End If
         Else
             If FrmMain.cmbMonth.SelectedIndex = 4 Then
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay - Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay - Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 9 Then
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay - Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay - Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
@@ -153,22 +147,22 @@ Partial Module Functions_Sub
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAS.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -223,22 +217,22 @@ Partial Module Functions_Sub
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Hour_1.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -272,22 +266,22 @@ Partial Module Functions_Sub
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Hour_Half_2.TimeOfDay + Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblTKh.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -320,7 +314,7 @@ Partial Module Functions_Sub
             ' Index 11 adds 4, indices 0, 1 and 2 add 5, index 3 adds 1, and all others subtract
             ' 7.
             If FrmMain.cmbMonth.SelectedIndex = 9 Then
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay - Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay - Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
@@ -330,22 +324,22 @@ Partial Module Functions_Sub
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Hour_1.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -360,7 +354,7 @@ Partial Module Functions_Sub
             End If
         Else
             If FrmMain.cmbMonth.SelectedIndex = 9 Then
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay - Namaz_Subh_Mz.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay - Min_2.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
@@ -370,22 +364,22 @@ Partial Module Functions_Sub
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
                 '--Mah Zilhaj--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 0 Then
                 '--Mah Muharam--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 1 Then
                 '--Mah Safar--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
                 '--Mah Rabiolawal--\\
-                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Zohrain.TimeOfDay
+                Time_Befor_Calc = Azan_Zohr.TimeOfDay + Min_5.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAZ.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
@@ -451,7 +445,7 @@ Partial Module Functions_Sub
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblGhKh.Text = Format(Hour_Time, "HH:mm:ss")
             Else
-                Time_Befor_Calc = Hour_Maghreb.TimeOfDay + Hour_1.TimeOfDay - Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Maghreb.TimeOfDay + Hour_1.TimeOfDay - Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblGhKh.Text = Format(Hour_Time, "HH:mm:ss")
             End If
@@ -486,7 +480,7 @@ Partial Module Functions_Sub
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblGhKh.Text = Format(Hour_Time, "HH:mm:ss")
             Else
-                Time_Befor_Calc = Hour_Maghreb.TimeOfDay - Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Maghreb.TimeOfDay - Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblGhKh.Text = Format(Hour_Time, "HH:mm:ss")
             End If
@@ -520,7 +514,7 @@ Partial Module Functions_Sub
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
-                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Hour_1.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Hour_1.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
@@ -545,7 +539,7 @@ Partial Module Functions_Sub
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
                 '--Mah Rabiosani--\\
-                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Hour_1.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Hour_1.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             Else
@@ -559,7 +553,7 @@ Partial Module Functions_Sub
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 10 Then
-                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 11 Then
@@ -584,7 +578,7 @@ Partial Module Functions_Sub
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
                 '--Mah Rabiosani--\\
-                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Namaz_Suratein.TimeOfDay
+                Time_Befor_Calc = Hour_Mozin.TimeOfDay + Min_4.TimeOfDay
                 Hour_Time = Convert.ToDateTime(Time_Befor_Calc.Hours & ":" & Time_Befor_Calc.Minutes & ":" & Time_Befor_Calc.Seconds)
                 FrmMain.lblAM.Text = Format(Hour_Time, "HH:mm:ss")
             Else
@@ -607,7 +601,6 @@ Partial Module Functions_Sub
         Tolo_Aftab = Convert.ToDateTime(FrmMain.lblTKh.Text)
         True_Hour_1 = Convert.ToDateTime("23:59:59")
         Zero_Hour = Convert.ToDateTime("00:00:00")
-        Time_04 = Convert.ToDateTime("00:04:00")
         ' Night_Part_1 runs to 23:59:59, not to 24:00:00, so the night comes out one second short.
         ' For example, an evening time of 18:00:00 and a morning time of 06:00:00 give 5:59:59 +
         ' 6:00:00 = 11:59:59.
@@ -623,8 +616,8 @@ Partial Module Functions_Sub
         ' The midpoint is the evening time plus half the night; with the numbers above, 18:00:00 +
         ' 5:59:59 = 23:59:59. Only Hours, Minutes and Seconds are kept, so a sum past 24 hours
         ' wraps. For example, 18:30:00 + 6:00:00 becomes 00:30:00.
-        _18 = Aftab.TimeOfDay + Half_Night.TimeOfDay
-        _Half_time_ = Convert.ToDateTime(_18.Hours & ":" & _18.Minutes & ":" & _18.Seconds)
+        Half_Time_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay
+        _Half_time_ = Convert.ToDateTime(Half_Time_Span.Hours & ":" & Half_Time_Span.Minutes & ":" & Half_Time_Span.Seconds)
 
         '\\/ and Change MOnth For Night season
         If (FrmMain.cmbMonth.SelectedIndex = 6 And FrmMain.cmbDays.SelectedIndex > 3) Or _
@@ -633,88 +626,88 @@ Partial Module Functions_Sub
             ' same date and the comparison orders times of day. When the midpoint is later than
             ' the offset, the offset is subtracted directly. For example, 01:10:00 - 00:40:00 =
             ' 00:30:00, and a midpoint of 23:59:59 gives 23:19:59.
-            If DateTime.Compare(_Half_time_, Namaz_Khastegar) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Khastegar.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_40) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_40.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
                 ' When the midpoint is at or before the offset, a plain subtraction would go below
                 ' midnight. So the remainder is taken back from 23:59:59 instead. For example, a
                 ' midpoint of 00:20:00 with the 00:40:00 offset leaves 00:20:00, giving 23:39:59.
                 ' That is one second earlier than a subtraction from 24:00:00 would give.
-                Hour_Night = Namaz_Khastegar.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_40.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
             '-\\/-: Mehram : Safar :-//\/
         ElseIf FrmMain.cmbMonth.SelectedIndex = 0 And FrmMain.cmbDays.SelectedIndex > 22 Then
-            If DateTime.Compare(_Half_time_, Namaz_Ghazawat) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Ghazawat.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_44) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_44.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Ghazawat.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_44.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 1 And FrmMain.cmbDays.SelectedIndex < 21 Then
-            If DateTime.Compare(_Half_time_, Namaz_Ghazawat) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Ghazawat.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_44) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_44.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Ghazawat.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_44.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 2 Then
             ' Month index 2 uses 22 minutes on every day, and month index 3 uses 26.
-            If DateTime.Compare(_Half_time_, Namaz_Jaafar) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Jaafar.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_22) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_22.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Jaafar.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_22.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 3 Then
-            If DateTime.Compare(_Half_time_, Namaz_Shban) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Shban.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_26) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_26.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Shban.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_26.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 4 And FrmMain.cmbDays.SelectedIndex > 7 Then
             ' Month index 4 from day index 8 on uses 45 minutes; its earlier days use the default.
-            If DateTime.Compare(_Half_time_, Namaz_Jomagh) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Jomagh.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_45) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_45.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Jomagh.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_45.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 8 And FrmMain.cmbDays.SelectedIndex > 9 Then
             ' Month index 8 from day index 10 on uses 42 minutes.
-            If DateTime.Compare(_Half_time_, Namaz_Rokoo_Sajdah) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Rokoo_Sajdah.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_42) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_42.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Rokoo_Sajdah.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_42.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > -1 And _
@@ -722,61 +715,61 @@ Partial Module Functions_Sub
             ' The "> -1" test keeps an unselected day (index -1) out of this window. Day indices 0
             ' to 18 of month index 9 use 42 minutes, indices 19 to 26 use 44, and index 27 onward
             ' uses the default.
-            If DateTime.Compare(_Half_time_, Namaz_Rokoo_Sajdah) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Rokoo_Sajdah.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_42) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_42.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Rokoo_Sajdah.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_42.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 9 And FrmMain.cmbDays.SelectedIndex > 18 And _
                 FrmMain.cmbDays.SelectedIndex < 27 Then
-            If DateTime.Compare(_Half_time_, Namaz_Ghazawat) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Ghazawat.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_44) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_44.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Ghazawat.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_44.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 10 And FrmMain.cmbDays.SelectedIndex > 27 Then
             ' Month index 10 from day index 28 on uses 40 minutes.
-            If DateTime.Compare(_Half_time_, Namaz_Khastegar) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Khastegar.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_40) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_40.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Khastegar.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_40.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         ElseIf FrmMain.cmbMonth.SelectedIndex = 11 And FrmMain.cmbDays.SelectedIndex < 25 Then
             ' Month index 11 below day index 25 uses 42 minutes; its later days use the default.
-            If DateTime.Compare(_Half_time_, Namaz_Rokoo_Sajdah) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Namaz_Rokoo_Sajdah.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_42) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_42.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Namaz_Rokoo_Sajdah.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_42.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         Else
-            If DateTime.Compare(_Half_time_, Yeki_Namaz) > 0 Then
-                _22 = Aftab.TimeOfDay + Half_Night.TimeOfDay - Yeki_Namaz.TimeOfDay
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+            If DateTime.Compare(_Half_time_, Min_15) > 0 Then
+                Nima_Shab_Span = Aftab.TimeOfDay + Half_Night.TimeOfDay - Min_15.TimeOfDay
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             Else
-                Hour_Night = Yeki_Namaz.TimeOfDay - _Half_time_.TimeOfDay
-                _22 = True_Hour_1.TimeOfDay - Hour_Night
-                Nima_Shab_2 = Convert.ToDateTime(_22.Hours & ":" & _22.Minutes & ":" & _22.Seconds)
+                Hour_Night = Min_15.TimeOfDay - _Half_time_.TimeOfDay
+                Nima_Shab_Span = True_Hour_1.TimeOfDay - Hour_Night
+                Nima_Shab_2 = Convert.ToDateTime(Nima_Shab_Span.Hours & ":" & Nima_Shab_Span.Minutes & ":" & Nima_Shab_Span.Seconds)
                 FrmMain.lblNSH.Text = Format(Nima_Shab_2, "HH:mm:ss")
             End If
         End If
