@@ -270,10 +270,10 @@ Partial Public Class FrmMain
             ' The target is compared as text with no zero padding, so a five-minute interval must
             ' be entered as 0, 5 and 0 to match "0:5:0"; entering 00, 05 and 00 gives "00:05:00",
             ' which never matches.
-            Dim tmp As String = Txt_H.ControlText & ":" & Txt_M.ControlText & ":" & Txt_S.ControlText
+            Dim RotationTime As String = Txt_H.ControlText & ":" & Txt_M.ControlText & ":" & Txt_S.ControlText
             LblFullTime.Text = LblH.Text & ":" & LblM.Text & ":" & LblS.Text
             LabelItemTime.Text = LblH.Text & ":" & LblM.Text & ":" & LblS.Text
-            If LblFullTime.Text = tmp Then
+            If LblFullTime.Text = RotationTime Then
                 LblS.Text = "0" : LblM.Text = "0" : LblH.Text = "0"
                 Dim MaxRan As Integer = lvWallPapers.Items.Count - 1
                 ' Rnd is in [0, 1), so with 4 wallpapers the index is 0 to 3. With no wallpapers
@@ -295,7 +295,6 @@ Partial Public Class FrmMain
                 End If
             End If
         End If
-        Dim td As Date = Date.Now()
         If Tasks Is Nothing Then
             Exit Sub
         End If
@@ -354,7 +353,7 @@ Partial Public Class FrmMain
     Private Sub BtnAlert_Backup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnAlert_Backup.Click
         If sfdBackup.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' An existing file at the chosen path is overwritten.
-            My.Computer.FileSystem.CopyFile(AppDomain.CurrentDomain.BaseDirectory & "tasks.dat", sfdBackup.FileName, True)
+            My.Computer.FileSystem.CopyFile(TasksFile, sfdBackup.FileName, True)
             MsgBox("نسخه پشتیبان تهیه شده است.", MsgBoxStyle.Information, "هشدار")
         End If
     End Sub
@@ -364,7 +363,7 @@ Partial Public Class FrmMain
             If MsgBox("آیا می خواهید نسخه پشتیبان را بازیابی کنید?" & vbNewLine & "نسخه پشتیبان جایگزین هشدار های جاری می شود.", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "هشدار") = MsgBoxResult.Yes Then
                 ' The restored file replaces tasks.dat, and Tasks is cleared before the copy is
                 ' read back.
-                My.Computer.FileSystem.CopyFile(ofdBackup.FileName, AppDomain.CurrentDomain.BaseDirectory & "tasks.dat", True)
+                My.Computer.FileSystem.CopyFile(ofdBackup.FileName, TasksFile, True)
                 Tasks = Nothing
                 ReadTasks()
                 LoadTasks()
