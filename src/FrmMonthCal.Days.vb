@@ -194,14 +194,14 @@ Partial Public Class FrmMonthCal
     ''' <summary>The borderless window is moved by dragging its background or today's face.</summary>
     Private Sub Back_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles LblBack.MouseDown, Panel1.MouseDown, LblDayy.MouseDown
         Dim grip As Point = PointToClient(Control.MousePosition)
-        a = grip.X
-        b = grip.Y
+        gripX = grip.X
+        gripY = grip.Y
     End Sub
 
     Private Sub Back_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles LblBack.MouseMove, Panel1.MouseMove, LblDayy.MouseMove
         If e.Button <> MouseButtons.Left Then Exit Sub
         newPoint = Control.MousePosition
-        newPoint.Offset(-a, -b)
+        newPoint.Offset(-gripX, -gripY)
         Location = newPoint
     End Sub
 End Class

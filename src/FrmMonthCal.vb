@@ -26,8 +26,8 @@ Partial Public Class FrmMonthCal
     Friend WithEvents LblWeekdayy As System.Windows.Forms.Label
 
 #Region " Fields "
-    Private a As Integer
-    Private b As Integer
+    Private gripX As Integer
+    Private gripY As Integer
     Private newPoint As New Point
     Private _SelectedDay As Integer
     ''' <summary>
