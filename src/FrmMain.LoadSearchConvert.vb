@@ -296,21 +296,21 @@ ErrorTrap:
         End Try
     End Sub
     ''' <summary>
-    ''' If nothing is selected, the loop ends with int equal to Count. Items(int) then throws, and
-    ''' the empty Catch turns the click into a no-op.
+    ''' If nothing is selected, the loop ends with selected equal to Count. Items(selected) then
+    ''' throws, and the empty Catch turns the click into a no-op.
     ''' </summary>
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
         Try
-            Dim int As Integer
+            Dim selected As Integer
             ' Nothing as Integer is 0, so the scan starts at the first row and stops at the first
             ' selected one.
-            For int = Nothing To lvWallPapers.Items.Count - 1
-                If lvWallPapers.Items(int).Selected Then Exit For
-            Next int
+            For selected = Nothing To lvWallPapers.Items.Count - 1
+                If lvWallPapers.Items(selected).Selected Then Exit For
+            Next selected
             If lvWallPapers.Items.Count <> Nothing Then
-                If MessageBox.Show("حذف؟" & vbNewLine & lvWallPapers.Items(int).Text, "مدیریت کاغذدیواری", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, _
+                If MessageBox.Show("حذف؟" & vbNewLine & lvWallPapers.Items(selected).Text, "مدیریت کاغذدیواری", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, _
                  MessageBoxOptions.RightAlign) = Windows.Forms.DialogResult.Yes Then
-                    lvWallPapers.Items.RemoveAt(int)
+                    lvWallPapers.Items.RemoveAt(selected)
                     PicDesk.Image = Nothing
                     PicDesk.Tag = Nothing
                     PicDesk.AccessibleDescription = Nothing
@@ -326,29 +326,29 @@ ErrorTrap:
     ''' </summary>
     Private Sub BtnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSet.Click
         Try
-            Dim int1 As Integer
-            For int1 = Nothing To lvWallPapers.Items.Count - 1
-                If lvWallPapers.Items(int1).Selected Then Exit For
-            Next int1
-            If int1 = lvWallPapers.Items.Count Then Exit Sub
-            Dim int As Integer
-            For int = Nothing To lvWallPapers.Items.Count - 1
-                lvWallPapers.Items.Item(int).SubItems(3).Text = "False"
-            Next int
+            Dim selected As Integer
+            For selected = Nothing To lvWallPapers.Items.Count - 1
+                If lvWallPapers.Items(selected).Selected Then Exit For
+            Next selected
+            If selected = lvWallPapers.Items.Count Then Exit Sub
+            Dim row As Integer
+            For row = Nothing To lvWallPapers.Items.Count - 1
+                lvWallPapers.Items.Item(row).SubItems(3).Text = "False"
+            Next row
             If lvWallPapers.Items.Count <> Nothing Then
                 ' The style is compared in lower case, so "Stretched" as written by BtnAdd matches
                 ' "stretched".
-                Select Case lvWallPapers.Items(int1).SubItems(1).Text.ToLower
+                Select Case lvWallPapers.Items(selected).SubItems(1).Text.ToLower
                     Case Is = "centered"
-                        myWallPaper.Change(lvWallPapers.Items(int1).SubItems(2).Text, Wallpaper.WallpaperStyle.Centered)
+                        myWallPaper.Change(lvWallPapers.Items(selected).SubItems(2).Text, Wallpaper.WallpaperStyle.Centered)
                     Case Is = "tiled"
-                        myWallPaper.Change(lvWallPapers.Items(int1).SubItems(2).Text, Wallpaper.WallpaperStyle.Tiled)
+                        myWallPaper.Change(lvWallPapers.Items(selected).SubItems(2).Text, Wallpaper.WallpaperStyle.Tiled)
                     Case Is = "stretched"
-                        myWallPaper.Change(lvWallPapers.Items(int1).SubItems(2).Text, Wallpaper.WallpaperStyle.Stretched)
+                        myWallPaper.Change(lvWallPapers.Items(selected).SubItems(2).Text, Wallpaper.WallpaperStyle.Stretched)
                 End Select
                 ' The row is marked current even if its style text matched no case above. The flag
                 ' is only saved when SaveList runs later, because this handler does not call it.
-                lvWallPapers.Items.Item(int1).SubItems(3).Text = "True"
+                lvWallPapers.Items.Item(selected).SubItems(3).Text = "True"
             End If
         Catch ex As Exception
         End Try
