@@ -121,7 +121,7 @@ ErrorHandler:
         Return Math.Round(sngToConvertMult * sngMultSelect, 4)
     End Function
     Public Sub SaveList()
-        Dim iI As Integer
+        Dim i As Integer
 
         ' FileMode.Create replaces any existing list, so the file holds only the items written
         ' below.
@@ -131,12 +131,12 @@ ErrorHandler:
         Try
             ' Each item is stored as four strings in this fixed order. GetList reads them back in
             ' the same order, so both methods must change together.
-            For iI = 0 To frmMain.lvWallPapers.Items.Count - 1
+            For i = 0 To frmMain.lvWallPapers.Items.Count - 1
                 With frmMain
-                    brWriter.Write(.lvWallPapers.Items(iI).Text)
-                    brWriter.Write(.lvWallPapers.Items(iI).SubItems(1).Text)
-                    brWriter.Write(.lvWallPapers.Items(iI).SubItems(2).Text)
-                    brWriter.Write(.lvWallPapers.Items(iI).SubItems(3).Text)
+                    brWriter.Write(.lvWallPapers.Items(i).Text)
+                    brWriter.Write(.lvWallPapers.Items(i).SubItems(1).Text)
+                    brWriter.Write(.lvWallPapers.Items(i).SubItems(2).Text)
+                    brWriter.Write(.lvWallPapers.Items(i).SubItems(3).Text)
                 End With
             Next
 
